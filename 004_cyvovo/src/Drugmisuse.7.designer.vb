@@ -1,0 +1,92 @@
+Partial Class Drugmisuse
+    Inherits RenneRio.FrmBlank
+
+#Region " Windows Form Designer generated code "
+
+    Friend WithEvents RadioButton5 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton4 As System.Windows.Forms.RadioButton
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents TextBox2 As System.Windows.Forms.TextBox
+    Friend WithEvents RCvalue25 As RenneRio.RCvalue
+    Friend WithEvents SubmitFrame13 As RenneRio.SubmitFrame
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents RadioButton3 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton2 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton1 As System.Windows.Forms.RadioButton
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents RCvalue30 As RenneRio.RCvalue
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents TxtContract1 As System.Windows.Forms.TextBox
+    Friend WithEvents TxtContract2 As System.Windows.Forms.TextBox
+    Friend WithEvents RCNotReg As RenneRio.RCvalue
+    Friend WithEvents BtnRegimeHist As System.Windows.Forms.Button
+    Friend WithEvents image As System.Windows.Forms.DataGridViewImageColumn
+    Friend WithEvents two As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents three As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents four As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents RCMedReview As RenneRio.RCvalue
+    Friend WithEvents DTPickerMedReview As System.Windows.Forms.DateTimePicker
+    Friend WithEvents HistGrid2 As System.Windows.Forms.DataGridView
+    Friend WithEvents DataGridViewImageColumn1 As System.Windows.Forms.DataGridViewImageColumn
+    Friend WithEvents DataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn3 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents StartDate As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Description As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Comments As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents LblReferral As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents CmboRefer As System.Windows.Forms.ComboBox
+    Friend WithEvents RCReview As RenneRio.RCvalue
+    Friend WithEvents RCReferral As RenneRio.RCvalue
+    Friend WithEvents TabPage8 As System.Windows.Forms.TabPage
+    Friend WithEvents RCvalue29 As RenneRio.RCvalue
+    Friend WithEvents RCvalue28 As RenneRio.RCvalue
+    Friend WithEvents RCvalue7 As RenneRio.RCvalue
+    Friend WithEvents RCvalue9 As RenneRio.RCvalue
+    Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents RCvalue3 As RenneRio.RCvalue
+    Friend WithEvents RCvalue2 As RenneRio.RCvalue
+    Friend WithEvents RCvalue32 As RenneRio.RCvalue
+    Friend WithEvents RCvalue33 As RenneRio.RCvalue
+    Friend WithEvents RCvalue34 As RenneRio.RCvalue
+    Friend WithEvents RCvalue35 As RenneRio.RCvalue
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents BtnImm As System.Windows.Forms.Button
+    Friend WithEvents BtnBack As System.Windows.Forms.Button
+    Friend WithEvents RCTox2 As RenneRio.RCvalue
+    Friend WithEvents Label39 As System.Windows.Forms.Label
+    Friend WithEvents RCSMR2 As RenneRio.RCvalue
+    Friend WithEvents RCChristo2 As RenneRio.RCvalue
+    Friend WithEvents Label38 As System.Windows.Forms.Label
+    Friend WithEvents RCMeth2 As RenneRio.RCvalue
+    Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
+    Friend WithEvents BtnNewPat As System.Windows.Forms.Button
+    Friend WithEvents RCHepBImmune As RenneRio.RCvalue
+    Friend WithEvents RCHepAImmune As RenneRio.RCvalue
+    Friend WithEvents RcCHepAB As RenneRio.RcCombo
+    Friend WithEvents RcCHepB As RenneRio.RcCombo
+    Friend WithEvents RcCHepA As RenneRio.RcCombo
+    Friend WithEvents CmboContract2 As System.Windows.Forms.ComboBox
+    Friend WithEvents CmboContract1 As System.Windows.Forms.ComboBox
+    Friend WithEvents RcCStart1 As RenneRio.RcCombo
+    Friend WithEvents CmboDrug2 As System.Windows.Forms.ComboBox
+    Friend WithEvents RcCStart2 As RenneRio.RcCombo
+    Friend WithEvents CmboDrug1 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label41 As System.Windows.Forms.Label
+    Friend WithEvents Label43 As System.Windows.Forms.Label
+    Friend WithEvents Label42 As System.Windows.Forms.Label
+    Friend WithEvents SubmitFrame10 As RenneRio.SubmitFrame
+    Friend WithEvents LblHepB As System.Windows.Forms.Label
+    Friend WithEvents RCvalue18 As RenneRio.RCvalue
+#End Region
+
+End Class
