@@ -812,7 +812,7 @@ Public Module Main
     Public Function getinisetting(ByVal section As String, ByVal key As String) As String
         Dim SName As String, KeyName As String, StrDef As String, Reply As String, ReplySize As Integer
         Dim RetLen As Long, ReturnedString As String, Length As Integer, IniFile As String
-        IniFile = Application.StartupPath & "\talrivik.ini"
+        IniFile = Windows.Forms.Application.StartupPath & "\talrivik.ini"
         ReturnedString = Space(255)
         Length = Len(ReturnedString)
         StrDef = " "

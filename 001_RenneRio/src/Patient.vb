@@ -208,7 +208,7 @@ Public Class Patient
     ''' This has no Implements clause, so it can only be reached through a RenneRio.Patient
     ''' reference, not through NewGpass.Patient.
     ''' </summary>
-    Public Function ClinicalEventsLite() As NewGpass.IGPASSCollection
+    Public Function ClinicalEventsLite() As NewGpass.IGPASSCollection Implements NewGpass.Patient.ClinicalEventsLite
         Return Nothing
     End Function
 

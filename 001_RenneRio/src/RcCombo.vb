@@ -127,7 +127,7 @@ Partial Public Class RcCombo
 
 		' HiddenExtension must not be Nothing here, or Length throws.
 		ExtInt = StrHiddenExtension.Length
-		RCExtInt = ExtInt 'use in readcodes.dll
+		CmboExtInt = ExtInt 'use in readcodes.dll
 
 		' ReadCode must be at least five characters. Only the first five are matched, with quotes
 		' doubled for the filter, e.g. "ABCDE12" gives readcode in('ABCDE'), newest start date
@@ -421,6 +421,7 @@ Partial Public Class RcCombo
     Public Sub New()
 
         InitializeComponent()
+        UserControl_Initialize()
         ' Each instance adds itself to FrmBlank.ComboCollection when it is constructed.
         FrmBlank.ComboCollection.Add(Me)
 

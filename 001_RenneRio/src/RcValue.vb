@@ -41,6 +41,7 @@ Public Class RCvalue
     <System.Diagnostics.DebuggerNonUserCode()> _
     Public Sub New()
         InitializeComponent()
+        UserControl_Initialize()
         ' Every new instance, including ones built only to be thrown away, is appended to
         ' FrmBlank.RcCollection.
         FrmBlank.RcCollection.Add(Me)

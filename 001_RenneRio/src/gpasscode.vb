@@ -1,5 +1,3 @@
-Imports NewGpass.Patient
-Imports NewGpass.Clinician
 
 
 Public Module gpasscode

@@ -1,0 +1,69 @@
+#!/usr/bin/env bash
+# Starts one of the templates against the stand-ins in stubs/ (the Vision host, its database,
+# the browser).
+#   stubs/start.sh lo_alcbi|loalcbi|mirinex|cyvovo [arguments for the program]
+# Settings (environment variables) that are unset get these defaults; DATA is
+# $XDG_DATA_HOME/talrivik-stubs, else ~/.local/share/talrivik-stubs, else $TMPDIR/talrivik-stubs:
+#   VISION_DB=DATA/vision.db        the stand-in database; made from stubs/vision-db.sql when absent
+#   VISION_PATIENT_ID=1             the patient selected in Vision (0 or empty: none)
+#   VISION_CONSULTATION_ID=0        the consultation open in Vision (0 or empty: none)
+#   VISION_STAFF_ID=1               the staff member logged in to Vision
+#   VISION_FILED_OUT=DATA/filed.xml the file that filing appends each message to
+#   BROWSER_LOG=DATA/browser.log    the file that the browser stand-in appends each address to
+# It also sets LANG=en_GB.UTF-8 (and clears LC_ALL) and registers stubs/browser.sh as the web
+# browser in the Mono registry (HKEY_CLASSES_ROOT\http\shell\open\command).
+# The program must have been built first: dotnet build <its folder>/src.
+set -euo pipefail
+
+stubs=$(cd "$(dirname "${BASH_SOURCE[0]}")" && pwd)
+repo=$(dirname "$stubs")
+
+usage() {
+    echo "usage: stubs/start.sh lo_alcbi|mirinex|cyvovo [arguments for the program]" >&2
+    exit 2
+}
+[ $# -ge 1 ] || usage
+case "$1" in
+    lo_alcbi|loalcbi) project="$repo/002_loalcbi/src"; exe="$project/bin/Debug/loalcbi.exe" ;;
+    mirinex)          project="$repo/003_mirinex/src"; exe="$project/bin/Debug/mirinex.exe" ;;
+    cyvovo)           project="$repo/004_cyvovo/src";  exe="$project/bin/Debug/cyvovo.exe" ;;
+    *) usage ;;
+esac
+shift
+if [ ! -f "$exe" ]; then
+    echo "start.sh: $exe is not built: run  dotnet build $project" >&2
+    exit 1
+fi
+
+if [ -n "${XDG_DATA_HOME:-}" ]; then
+    data="$XDG_DATA_HOME/talrivik-stubs"
+elif [ -n "${HOME:-}" ]; then
+    data="$HOME/.local/share/talrivik-stubs"
+else
+    data="${TMPDIR:-/tmp}/talrivik-stubs"
+fi
+mkdir -p "$data"
+
+export VISION_DB="${VISION_DB:-$data/vision.db}"
+export VISION_PATIENT_ID="${VISION_PATIENT_ID-1}"
+export VISION_CONSULTATION_ID="${VISION_CONSULTATION_ID-0}"
+export VISION_STAFF_ID="${VISION_STAFF_ID-1}"
+export VISION_FILED_OUT="${VISION_FILED_OUT:-$data/filed.xml}"
+export BROWSER_LOG="${BROWSER_LOG:-$data/browser.log}"
+# The templates write dates as dd/MM/yyyy and read day/month/year text.
+export LANG=en_GB.UTF-8
+unset LC_ALL
+
+tool="$stubs/VisionDb/bin/Debug/VisionDb.exe"
+if [ ! -f "$tool" ]; then
+    dotnet build "$stubs/VisionDb/VisionDb.vbproj" -nologo -v q >&2
+fi
+if [ ! -f "$VISION_DB" ]; then
+    mkdir -p "$(dirname "$VISION_DB")"
+    mono "$tool" "$VISION_DB" "$stubs/vision-db.sql"
+fi
+if ! mono "$tool" --register-browser "\"$stubs/browser.sh\" \"%1\""; then
+    echo "start.sh: warning: could not register stubs/browser.sh as the browser; links will not open" >&2
+fi
+
+exec mono "$exe" "$@"

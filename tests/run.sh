@@ -1,0 +1,11 @@
+#!/bin/bash
+# Builds every project and runs the tests under Mono, in a display of their own (Xvfb), with a
+# registry and home folder of their own, so nothing of the user's is read or written.
+set -euo pipefail
+cd "$(dirname "$0")/.."
+dotnet build TalriVik.sln -nologo -v q
+runner="${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe"
+scratch=$(mktemp -d)
+trap 'rm -rf "$scratch"' EXIT
+export HOME="$scratch" MONO_REGISTRY_PATH="$scratch/registry" LANG=en_GB.UTF-8
+xvfb-run -a mono "$runner" tests/bin/Debug/Tests.dll -noshadow "$@"
