@@ -10,6 +10,7 @@
 #   VISION_STAFF_ID=1               the staff member logged in to Vision
 #   VISION_FILED_OUT=DATA/filed.xml the file that filing appends each message to
 #   BROWSER_LOG=DATA/browser.log    the file that the browser stand-in appends each address to
+#   MONO_REGISTRY_PATH=DATA/registry  Mono's machine registry, where the browser is registered
 # It also sets LANG=en_GB.UTF-8 (and clears LC_ALL) and registers stubs/browser.sh as the web
 # browser in the Mono registry (HKEY_CLASSES_ROOT\http\shell\open\command).
 # The program must have been built first: dotnet build <its folder>/src.
@@ -50,6 +51,7 @@ export VISION_CONSULTATION_ID="${VISION_CONSULTATION_ID-0}"
 export VISION_STAFF_ID="${VISION_STAFF_ID-1}"
 export VISION_FILED_OUT="${VISION_FILED_OUT:-$data/filed.xml}"
 export BROWSER_LOG="${BROWSER_LOG:-$data/browser.log}"
+export MONO_REGISTRY_PATH="${MONO_REGISTRY_PATH:-$data/registry}"
 # The templates write dates as dd/MM/yyyy and read day/month/year text.
 export LANG=en_GB.UTF-8
 unset LC_ALL

@@ -8,4 +8,4 @@ runner="${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tool
 scratch=$(mktemp -d)
 trap 'rm -rf "$scratch"' EXIT
 export HOME="$scratch" MONO_REGISTRY_PATH="$scratch/registry" LANG=en_GB.UTF-8
-xvfb-run -a mono "$runner" tests/bin/Debug/Tests.dll -noshadow "$@"
+xvfb-run -a mono "$runner" tests/*/bin/Debug/*.Tests.dll -noshadow "$@"

@@ -89,7 +89,7 @@ Partial Class FrmBlank
         '
         Me.ToolStripButton7.Image = My.Resources.Resources.NoAction
         Me.ToolStripButton7.Name = "ToolStripButton7"
-        Me.ToolStripButton7.Text = "Close without saving"
+        Me.ToolStripButton7.Text = "Close"
         '
         'ToolStripButton1
         '
