@@ -3,9 +3,11 @@
 # registry and home folder of their own, so nothing of the user's is read or written.
 set -euo pipefail
 cd "$(dirname "$0")/.."
-dotnet build TalriVik.sln -nologo -v q
-runner="${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe"
+dotnet build TalriVik.sln -nologo -v q -clp:ErrorsOnly
+runner="${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net472"
 scratch=$(mktemp -d)
 trap 'rm -rf "$scratch"' EXIT
+# The runner is the program the tests run in, so talrivik.ini is read beside its copy.
+cp -r "$runner" "$scratch/runner"
 export HOME="$scratch" MONO_REGISTRY_PATH="$scratch/registry" LANG=en_GB.UTF-8
-xvfb-run -a mono "$runner" tests/*/bin/Debug/*.Tests.dll -noshadow "$@"
+xvfb-run -a mono "$scratch/runner/xunit.console.exe" tests/*/bin/Debug/*.Tests.dll -noshadow "$@"
