@@ -13,7 +13,7 @@
 #   MONO_REGISTRY_PATH=DATA/registry  Mono's machine registry, where the browser is registered
 # It also sets LANG=en_GB.UTF-8 (and clears LC_ALL) and registers stubs/browser.sh as the web
 # browser in the Mono registry (HKEY_CLASSES_ROOT\http\shell\open\command).
-# The program must have been built first: dotnet build <its folder>/src.
+# A program not built yet is built first.
 set -euo pipefail
 
 stubs=$(cd "$(dirname "${BASH_SOURCE[0]}")" && pwd)
@@ -32,8 +32,7 @@ case "$1" in
 esac
 shift
 if [ ! -f "$exe" ]; then
-    echo "start.sh: $exe is not built: run  dotnet build $project" >&2
-    exit 1
+    dotnet build "$project" -nologo -v q -clp:ErrorsOnly >&2
 fi
 
 if [ -n "${XDG_DATA_HOME:-}" ]; then
