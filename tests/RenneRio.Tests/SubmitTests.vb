@@ -35,6 +35,7 @@ Public Class SubmitTests
         Assert.Contains(Attribute("NUM_RESULT", "58"), Main.rcData)
         Assert.Contains(Attribute("MEASURE", "MEA097"), Main.rcData)
         Assert.Contains(Attribute("EVENTDATE", "14/03/2024"), Main.rcData)
+        Assert.Contains(Attribute("PRIORITY", "2"), Main.rcData)
     End Sub
 
     <Fact>
