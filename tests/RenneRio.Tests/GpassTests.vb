@@ -10,7 +10,7 @@ Public Class GpassTests
     Private Blank As FrmBlank
 
     Public Sub New()
-        UseVision(0)
+        UseVision(1)
         Answering(Sub() Blank = New FrmBlank)
         Environment.SetEnvironmentVariable("GPASS_DATA", Path.Combine(Repo, "stubs", "gpass-data.xml"))
         Environment.SetEnvironmentVariable("GPASS_PATIENT_ID", "1001")
@@ -50,6 +50,21 @@ Public Class GpassTests
         Assert.Equal(345, Main.NewEncounter.Comment2.Length)
         Dim Saved = FrmBlank.p.ClinicalEvents.Cast(Of Object).Where(Function(Evt) TypeOf Evt Is NewGpass.ReadCodeEvent AndAlso Evt.ReadCode = "136..")
         Assert.Equal("(28) a week", Saved.Single.ReadCodeMeaningExtension)
+    End Sub
+
+    <Fact>
+    Public Sub TheFormFilesToGpassWithItsClinicianAndNotes()
+        Main.ConsultType = "1"
+        Blank.CBoxClinician.Items.Add("Dr Ann Smith")
+        Blank.CBoxClinician.SelectedIndex = Blank.CBoxClinician.Items.Count - 1
+        Blank.ClinicalNotes.Text = "Seen with daughter"
+        Dim Rc As New RCvalue
+        Rc.ReadCode = "6896."
+        Rc.Value = 1
+        Answering(Sub() Blank.ToolStripButton6.PerformClick())
+        Assert.Equal("Dr Ann Smith", Main.NewEncounter.Clinician.Name)
+        Assert.Equal("Seen with daughter", Main.NewEncounter.Comment)
+        Assert.Contains(FrmBlank.p.ClinicalEvents.Cast(Of Object), Function(Evt) TypeOf Evt Is NewGpass.ReadCodeEvent AndAlso Evt.ReadCode = "6896.")
     End Sub
 
     <Fact>
