@@ -12,10 +12,11 @@ Public Class rcclass
 
     ''' <summary>
     ''' The parameters do not follow field order: Rcode and Term_ID come after the extensions, so
-    ''' named arguments avoid mix-ups. An omitted Term_ID_E becomes "000000", and an omitted Type
-    ''' becomes an empty string.
+    ''' named arguments avoid mix-ups. Omitted extensions, code and Term_ID are empty (a blank
+    ''' list entry), an omitted Term_ID_E becomes "000000", and an omitted Type becomes an empty
+    ''' string.
     ''' </summary>
-    Public Sub New(ByVal ReadCaption As String, ByVal ReadDescription As String, ByVal RC_Priority As Short, ByVal ReadExtension As String, ByVal ReadHiddenExtension As String, ByVal Rcode As String, ByVal Term_ID As String, Optional ByVal Term_ID_E As String = "000000", Optional ByVal [Type] As String = "")
+    Public Sub New(ByVal ReadCaption As String, ByVal ReadDescription As String, ByVal RC_Priority As Short, Optional ByVal ReadExtension As String = "", Optional ByVal ReadHiddenExtension As String = "", Optional ByVal Rcode As String = "", Optional ByVal Term_ID As String = "", Optional ByVal Term_ID_E As String = "000000", Optional ByVal [Type] As String = "")
 
         Caption = ReadCaption
         Description = ReadDescription

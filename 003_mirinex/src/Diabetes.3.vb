@@ -11,6 +11,9 @@ Partial Public Class Diabetes
     ''' header row at -1, change nothing.
     ''' </summary>
     Private Sub HistGridx_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles HistGridX.CellContentClick
+        ' Focus leaves the grid first: under Mono, clearing the tab pages while a control on one of
+        ' them has the focus throws.
+        TreeView1.Focus()
         Select Case e.RowIndex
             Case 0 'Summary
                 ' Clearing first means only one topic page is ever shown at a time.

@@ -144,8 +144,8 @@ Partial Public Class Diabetes
                     ' result leaves them as they are. Clearing albumin later resets only the
                     ' albumin section, not these flags.
                     If RCMicroAlb.Value = 1 Or RCAlbuminuria.Value = 1 Then
-                        If GridArray3(19, 1) = "" Then ChangeStatus("Fail", RCACE, LblACE)
-                        If GridArray3(20, 1) = "" Then ChangeStatus("Fail", RCA2, LblA2)
+                        If GridArray3(22, 1) = "" Then ChangeStatus("Fail", RCACE, LblACE)
+                        If GridArray3(23, 1) = "" Then ChangeStatus("Fail", RCA2, LblA2)
                     End If
                 End If
             End If

@@ -264,7 +264,7 @@ Partial Public Class Diabetes
             PopArray3(25, rhistory.ReadCode, "Dipstick result", rhistory.StartDate, rhistory.ReadCodeDescription, "4674.", "4675.", "4676.", "4678.", "", "", "", "")
             PopArray3(26, rhistory.ReadCode, "Height", rhistory.StartDate, rhistory.ReadCodeMeaningExtension, "229..", "", "", "", "", "", "", "")
             PopArray3(27, rhistory.ReadCode, "Weight", rhistory.StartDate, rhistory.ReadCodeMeaningExtension, "22A..", "", "", "", "", "", "", "")
-            PopArray3(28, rhistory.ReadCode, "Max BP therapy", rhistory.StartDate, "", "28BL0.", "", "", "", "", "", "", "")
+            PopArray3(28, rhistory.ReadCode, "Max BP therapy", rhistory.StartDate, "", "8BL0.", "", "", "", "", "", "", "")
             PopArray3(29, rhistory.ReadCode, "BP refused", rhistory.StartDate, "", "8I3Y.", "", "", "", "", "", "", "")
             PopArray3(30, rhistory.ReadCode, "Depression screening", rhistory.StartDate, "", "6896.", "", "", "", "", "", "", "")
             PopArray3(31, rhistory.ReadCode, "Serum creatinine", rhistory.StartDate, rhistory.ReadCodeMeaningExtension, "44J3.", "", "", "", "", "", "", "")

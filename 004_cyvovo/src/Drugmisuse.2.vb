@@ -107,6 +107,16 @@ Partial Public Class Drugmisuse
 
     End Sub
 
+    ''' <summary>
+    ''' Each history row as it loads: a prescribing regime row (8BA9.) also goes to
+    ''' PrescribingRegime (columns in its order: DateRecorded, StartDate, ReadCode, extension,
+    ''' description, Priority, Value), which keeps every regime row of a day.
+    ''' </summary>
+    Public Overrides Sub AddHistoryRow(ByVal StartDate As Date, ByVal DateRecorded As Date, ByVal Description As String, ByVal Extension As String, ByVal ReadCode As String, ByVal Priority As String, Optional ByVal Value As String = "")
+        If ReadCode = "8BA9." Then PrescribingRegime.Rows.Add(DateRecorded, StartDate, ReadCode, Extension, Description, Priority, Value)
+        MyBase.AddHistoryRow(StartDate, DateRecorded, Description, Extension, ReadCode, Priority, Value)
+    End Sub
+
     ' HistArray defined in class declaration to make global
     Public Shared HistArray As ArrayList = New ArrayList
 
@@ -226,6 +236,7 @@ Partial Public Class Drugmisuse
         ' opening. The removed pages still exist as fields and can be added back.
         TabControl1.TabPages.Clear()
         TabControl1.Controls.Add(TabPage1)
+        TabControl1.TabStop = False
 
         'fill array titles
         GridArray3(0, 0) = "Data"

@@ -826,5 +826,21 @@ Partial Public Class Drugmisuse
 
     End Sub 'End Show history
 
+    Private Sub PopHist(ByRef Name As Object, ByVal rcdate As Date, ByVal rcdescription As String, ByVal rccomments As String)
+        Dim I As Integer
+        For I = 0 To 20
+            ' A row with no date counts as free. Entries go into the first of 21 rows, and when
+            ' all are taken the entry is dropped. Name must be a two-dimensional array with at
+            ' least 21 rows and 3 columns.
+            If Name(I, 0) = "" Then
+                Name(I, 0) = rcdate
+                Name(I, 1) = rcdescription
+                Name(I, 2) = rccomments
+                Exit For
+            End If
+        Next I
+
+    End Sub
+
 
 End Class 'End of Main Class

@@ -205,6 +205,40 @@ Partial Public Class Drugmisuse
 
     End Sub
 
+    ''' <summary>
+    ''' Leaves the new patient page for the screen last chosen in the tree, or the summary when
+    ''' none was chosen.
+    ''' </summary>
+    Private Sub BtnBack_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnBack.Click
+        TabControl1.TabPages.Clear()
+        Select Case CurrentScreen
+            Case "ES"
+                TabControl1.Controls.Add(TabPage2)
+                RTFnotes.Rtf = My.Resources.StrRtfSMR24
+            Case "Monitoring"
+                TabControl1.Controls.Add(TabPage4)
+                RTFnotes.Rtf = My.Resources.StrRtfMonitoring
+            Case "Assessment"
+                TabControl1.Controls.Add(TabPage5)
+                RTFnotes.Rtf = My.Resources.StrRtfChristo
+            Case "SexHealth"
+                TabControl1.Controls.Add(TabPage9)
+                RTFnotes.Rtf = ""
+            Case "BBV"
+                TabControl1.Controls.Add(TabPage6)
+                RTFnotes.Rtf = My.Resources.Strrtfhr
+            Case "Imm"
+                TabControl1.Controls.Add(TabPage7)
+                RTFnotes.Rtf = My.Resources.StrRtfHep
+            Case "History"
+                TabControl1.Controls.Add(TabPage3)
+                RTFnotes.Rtf = ""
+            Case Else
+                TabControl1.Controls.Add(TabPage1)
+                RTFnotes.Rtf = My.Resources.StrRtfSummary
+        End Select
+    End Sub
+
 #End Region
 
 #Region "Form Specific"
@@ -687,6 +721,182 @@ Partial Public Class Drugmisuse
                 HIVflag = False
             End If
         End If
+    End Sub
+
+    Private Sub RCAmnesty_ValueChange() Handles RCAmnesty.ValueChange
+        If FormLoaded Then
+            If RCAmnesty.Value = 1 Then
+                GetStatus(RCAmnesty, LblDefault)
+                ChangeStatus("Pass", RCAmnesty, LblDefault)
+            End If
+            If RCAmnesty.Value = 0 Then
+                ChangeStatus("Back", RCAmnesty, LblDefault)
+            End If
+        End If
+    End Sub
+
+    Private Sub RCBBV_ValueChange() Handles RCBBV.ValueChange
+        If FormLoaded Then
+            If RCBBV.Value = 1 Then
+                GetStatus(RCBBV, LblDefault)
+                ChangeStatus("Pass", RCBBV, LblDefault)
+            End If
+            If RCBBV.Value = 0 Then
+                ChangeStatus("Back", RCBBV, LblDefault)
+            End If
+        End If
+    End Sub
+
+    Private Sub RCBBVPrevention_ValueChange() Handles RCBBVPrevention.ValueChange
+        If FormLoaded Then
+            If RCBBVPrevention.Value = 1 Then
+                GetStatus(RCBBVPrevention, LblDefault)
+                ChangeStatus("Pass", RCBBVPrevention, LblDefault)
+            End If
+            If RCBBVPrevention.Value = 0 Then
+                ChangeStatus("Back", RCBBVPrevention, LblDefault)
+            End If
+        End If
+    End Sub
+
+    Private Sub RCContract_ValueChange() Handles RCContract.ValueChange
+        If FormLoaded Then
+            If RCContract.Value = 1 Then
+                GetStatus(RCContract, LblDefault)
+                ChangeStatus("Pass", RCContract, LblDefault)
+            End If
+            If RCContract.Value = 0 Then
+                ChangeStatus("Back", RCContract, LblDefault)
+            End If
+        End If
+    End Sub
+
+    Private Sub RCCopy_ValueChange() Handles RCCopy.ValueChange
+        If FormLoaded Then
+            If RCCopy.Value = 1 Then
+                GetStatus(RCCopy, LblDefault)
+                ChangeStatus("Pass", RCCopy, LblDefault)
+            End If
+            If RCCopy.Value = 0 Then
+                ChangeStatus("Back", RCCopy, LblDefault)
+            End If
+        End If
+    End Sub
+
+    Private Sub RCECG_ValueChange() Handles RCECG.ValueChange
+        If FormLoaded Then
+            If RCECG.Value = 1 Then
+                GetStatus(RCECG, LblDefault)
+                ChangeStatus("Pass", RCECG, LblDefault)
+            End If
+            If RCECG.Value = 0 Then
+                ChangeStatus("Back", RCECG, LblDefault)
+            End If
+        End If
+    End Sub
+
+    Private Sub RCMedReview_ValueChange() Handles RCMedReview.ValueChange
+        If FormLoaded Then
+            If RCMedReview.Value = 1 Then
+                GetStatus(RCMedReview, LblDefault)
+                ChangeStatus("Pass", RCMedReview, LblDefault)
+            End If
+            If RCMedReview.Value = 0 Then
+                ChangeStatus("Back", RCMedReview, LblDefault)
+            End If
+        End If
+    End Sub
+
+    Private Sub RCMeth_ValueChange() Handles RCMeth.ValueChange
+        If FormLoaded Then
+            If RCMeth.Value = 1 Then
+                GetStatus(RCMeth, LblDefault)
+                ChangeStatus("Pass", RCMeth, LblDefault)
+            End If
+            If RCMeth.Value = 0 Then
+                ChangeStatus("Back", RCMeth, LblDefault)
+            End If
+        End If
+    End Sub
+
+    Private Sub RCNotReg_ValueChange() Handles RCNotReg.ValueChange
+        If FormLoaded Then
+            If RCNotReg.Value = 1 Then
+                GetStatus(RCNotReg, LblDefault)
+                ChangeStatus("Pass", RCNotReg, LblDefault)
+            End If
+            If RCNotReg.Value = 0 Then
+                ChangeStatus("Back", RCNotReg, LblDefault)
+            End If
+        End If
+    End Sub
+
+    Private Sub RCPlan_ValueChange() Handles RCPlan.ValueChange
+        If FormLoaded Then
+            If RCPlan.Value = 1 Then
+                GetStatus(RCPlan, LblDefault)
+                ChangeStatus("Pass", RCPlan, LblDefault)
+            End If
+            If RCPlan.Value = 0 Then
+                ChangeStatus("Back", RCPlan, LblDefault)
+            End If
+        End If
+    End Sub
+
+    Private Sub RCReview_ValueChange() Handles RCReview.ValueChange
+        If FormLoaded Then
+            If RCReview.Value = 1 Then
+                GetStatus(RCReview, LblDefault)
+                ChangeStatus("Pass", RCReview, LblDefault)
+            End If
+            If RCReview.Value = 0 Then
+                ChangeStatus("Back", RCReview, LblDefault)
+            End If
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' One handler serves both dependent children answers, which count as one item on RCDepend.
+    ''' Dependentflag keeps RCDepend from being passed again while either stays set, and the answer
+    ''' not given is disabled until the other is cleared.
+    ''' </summary>
+    Private Sub RCYDepend_ValueChange() Handles RCYDepend.ValueChange, RCNoDepend.ValueChange
+        If FormLoaded Then
+            If RCYDepend.Value = 1 Or RCNoDepend.Value = 1 Then
+                If Not Dependentflag Then
+                    GetStatus(RCDepend, LblDefault)
+                    ChangeStatus("Pass", RCDepend, LblDefault)
+                    Dependentflag = True
+                End If
+                If RCYDepend.Value = 1 Then RCNoDepend.Enabled = False
+                If RCNoDepend.Value = 1 Then RCYDepend.Enabled = False
+            End If
+            If RCYDepend.Value = 0 And RCNoDepend.Value = 0 Then
+                ChangeStatus("Back", RCDepend, LblDefault)
+                Dependentflag = False
+                RCYDepend.Enabled = True
+                RCNoDepend.Enabled = True
+            End If
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' A new SMR date goes to RCSMR and ticks it. While Dates is set, RCSMR_ValueChange is
+    ''' putting the picker back to the consultation date, so the item is not ticked again.
+    ''' </summary>
+    Private Sub DateTimePicker2_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DateTimePicker2.ValueChanged
+        If Not FormLoaded Then Exit Sub
+        RCSMR.StartDate = DateTimePicker2.Value
+        If Not Dates Then RCSMR.Value = 1
+    End Sub
+
+    ''' <summary>
+    ''' The date the medication review is due goes to RCMedReview and ticks it.
+    ''' </summary>
+    Private Sub DTPickerMedReview_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DTPickerMedReview.ValueChanged
+        If Not FormLoaded Then Exit Sub
+        RCMedReview.StartDate = DTPickerMedReview.Value
+        RCMedReview.Value = 1
     End Sub
 
 #End Region

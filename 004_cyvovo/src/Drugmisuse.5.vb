@@ -114,6 +114,42 @@ Partial Public Class Drugmisuse
         End If
     End Sub
 
+    Private Sub RCPrevHepA_ValueChange() Handles RCPrevHepA.ValueChange
+        If FormLoaded = True Then
+            ' A previous infection, like a declined immunisation, settles the immunisation row.
+            If RCPrevHepA.Value = 1 Then
+                If ImmAflag = False Then
+                    GetStatus(RcCHepA, LblDefault)
+                    ChangeStatus("Pass", RcCHepA, LblDefault)
+                    ImmAflag = True
+                End If
+            End If
+
+            If RCPrevHepA.Value = 0 And RcCHepA.ReadCode = "" Then
+                ChangeStatus("Back", RcCHepA, LblDefault)
+                ImmAflag = False
+            End If
+        End If
+    End Sub
+
+    Private Sub RCPrevHepB_ValueChange() Handles RCPrevHepB.ValueChange
+        If FormLoaded = True Then
+            ' A previous infection, like a declined immunisation, settles the immunisation row.
+            If RCPrevHepB.Value = 1 Then
+                If ImmBflag = False Then
+                    GetStatus(RcCHepB, LblDefault)
+                    ChangeStatus("Pass", RcCHepB, LblDefault)
+                    ImmBflag = True
+                End If
+            End If
+
+            If RCPrevHepB.Value = 0 And RcCHepB.ReadCode = "" Then
+                ChangeStatus("Back", RcCHepB, LblDefault)
+                ImmBflag = False
+            End If
+        End If
+    End Sub
+
     Private Sub RcCHepA_SelectedIndexChanged() Handles RcCHepA.SelectedIndexChanged
         If FormLoaded = True Then
             If RcCHepA.ReadCode <> "" Then

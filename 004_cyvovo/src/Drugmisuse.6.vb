@@ -45,6 +45,42 @@ Partial Public Class Drugmisuse
         End If
     End Sub
 
+    ''' <summary>
+    ''' The first drug's twin of the two handlers above: a change to its drug or frequency
+    ''' clears the highlight on every first-drug field and flags the change.
+    ''' </summary>
+    Private Sub CmboDrug1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmboDrug1.SelectedIndexChanged, ComboFreq1.SelectedIndexChanged
+        If Not FormLoaded Then Exit Sub
+        RcCStart1.ComboBox1.BackColor = Color.White
+        CmboDrug1.BackColor = Color.White
+        TxtOther1.BackColor = Color.White
+        TxtDose1.BackColor = Color.White
+        ComboFreq1.BackColor = Color.White
+        Drug1Changed = True
+
+        If Not StartStop1 Then
+            RcCStart1.ComboBox1.SelectedIndex = 0
+            RcCStart1.ComboBox1.BackColor = Color.OrangeRed
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The referral answer marks RCReferral and goes on the review (RCReview, ticked with it) as
+    ''' its extension, which the history reads back as the referral status at the last review.
+    ''' </summary>
+    Private Sub CmboRefer_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmboRefer.SelectedIndexChanged
+        If Not FormLoaded Then Exit Sub
+
+        If CmboRefer.Text <> "" Then
+            GetStatus(RCReferral, LblDefault)
+            ChangeStatus("Pass", RCReferral, LblDefault)
+            RCReview.Value = 1
+        Else
+            ChangeStatus("Back", RCReferral, LblDefault)
+        End If
+        RCReview.Extension = CmboRefer.Text
+    End Sub
+
     'Override background worker complete method inherited from RenneRio
     Public Overrides Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs)
         ' Show_History and SetHighlight run before any tooltip is assigned, so the tooltips are
@@ -103,7 +139,7 @@ Partial Public Class Drugmisuse
     ''' Removes every tab page so that only TabPage8 remains, and replaces the notes with the
     ''' StrRtfNewPat resource. The other tabs are not re-added here.
     ''' </summary>
-    Private Sub BtnImm_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnImm.Click
+    Private Sub BtnImm_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnImm.Click, BtnNewPat.Click
         TabControl1.TabPages.Clear()
         TabControl1.Controls.Add(TabPage8)
         RTFnotes.Rtf = My.Resources.StrRtfNewPat
@@ -660,6 +696,15 @@ Partial Public Class Drugmisuse
     Private Sub BtnPlan_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnPlan.Click
         Dim planForm As New FrmPlan
         planForm.ShowDialog()
+    End Sub
+
+    Private Sub BtnRegimeHist_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnRegimeHist.Click
+        ' Show prescribing regime history grid
+        Dim FrmHistGrid As New FrmHistGrid
+
+        HistArray.Add(RegimeHist)
+        FrmHistGrid.ShowDialog()
+        HistArray.Clear()
     End Sub
 
     Private Sub LinkLARCLeaflet_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLARCLeaflet.LinkClicked

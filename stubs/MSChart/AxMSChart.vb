@@ -43,12 +43,19 @@ Namespace AxMSChart20Lib
             Dim Table As Array = TryCast(Data, Array)
             If Table Is Nothing OrElse Table.Rank <> 2 Then Exit Sub
             Dim Rows As Integer = Table.GetLength(0), Columns As Integer = Table.GetLength(1)
+            ' Values(column, row): the numbers of each series, Double.NaN where a cell holds none.
+            Dim Values(Columns - 1, Rows - 1) As Double
             Dim Low As Double = Double.MaxValue, High As Double = Double.MinValue, Number As Double
-            For Each Cell As Object In Table
-                If Cell IsNot Nothing AndAlso Double.TryParse(Cell.ToString, Number) Then
-                    Low = Math.Min(Low, Number)
-                    High = Math.Max(High, Number)
-                End If
+            For Column As Integer = 1 To Columns - 1
+                For Row As Integer = 0 To Rows - 1
+                    Dim Cell As Object = Table.GetValue(Row, Column)
+                    Values(Column, Row) = Double.NaN
+                    If Cell IsNot Nothing AndAlso Double.TryParse(Cell.ToString, Number) Then
+                        Values(Column, Row) = Number
+                        Low = Math.Min(Low, Number)
+                        High = Math.Max(High, Number)
+                    End If
+                Next
             Next
             If Low > High Then Exit Sub
             If High = Low Then High = Low + 1
@@ -58,9 +65,8 @@ Namespace AxMSChart20Lib
             For Column As Integer = 1 To Columns - 1
                 Dim Points As New List(Of PointF)
                 For Row As Integer = 0 To Rows - 1
-                    Dim Cell As Object = Table.GetValue(Row, Column)
-                    If Cell IsNot Nothing AndAlso Double.TryParse(Cell.ToString, Number) Then
-                        Points.Add(New PointF(Margin + If(Rows = 1, Width / 2, Width * Row / (Rows - 1)), Margin + Height * CSng((High - Number) / (High - Low))))
+                    If Not Double.IsNaN(Values(Column, Row)) Then
+                        Points.Add(New PointF(Margin + If(Rows = 1, Width / 2, Width * Row / (Rows - 1)), Margin + Height * CSng((High - Values(Column, Row)) / (High - Low))))
                     End If
                 Next
                 Using Line As New Pen(Colours((Column - 1) Mod Colours.Length), 2)
