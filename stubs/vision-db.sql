@@ -43,7 +43,7 @@ CREATE TABLE clinical (
     WeightKG   DOUBLE,             -- weight and BMI (22A..)
     BMI        DOUBLE,
     WAIST_CM   DOUBLE,             -- waist (22N0.)
-    HeightCM   DOUBLE,             -- height (229..)
+    HeightCM   DOUBLE,             -- height (229..), in metres as the templates read it
     Num_Result DOUBLE,             -- laboratory result (44PH., 42W5. ...)
     NUMERIC1   DOUBLE,             -- score (388k. ...)
     QUALIFIER  TEXT                -- 'P/A001', 'P/A002', 'N/A001' ...
@@ -123,7 +123,7 @@ INSERT INTO newadd (master_id, master_ty, auditflag, category, house_name, house
 INSERT INTO clinical (master_id, auditflag, sysdate, Eventdate, read_code, read_term, text, UNITS, Systolic, Diastolic, WeightKG, BMI, WAIST_CM, HeightCM, Num_Result, NUMERIC1, QUALIFIER) VALUES
     (1, 1, '2015-05-07 09:40:00', '2015-05-07', 'C10F.00', 'Type 2 diabetes mellitus', NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL),
     (1, 1, '2019-11-18 11:05:00', '2019-11-18', 'E240.00', 'Opioid type drug dependence', 'heroin, injecting until 2019', NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL),
-    (1, 1, '2023-06-01 10:15:00', '2023-06-01', '229..00', 'O/E - height', NULL, NULL, NULL, NULL, NULL, NULL, NULL, 178, NULL, NULL, NULL),
+    (1, 1, '2023-06-01 10:15:00', '2023-06-01', '229..00', 'O/E - height', NULL, NULL, NULL, NULL, NULL, NULL, NULL, 1.78, NULL, NULL, NULL),
     (1, 1, '2024-02-20 08:30:00', '2024-02-20', '42W5.00', 'Haemoglobin A1c level - IFCC standardised', NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, 58, NULL, NULL),
     (1, 1, '2024-02-20 08:30:00', '2024-02-20', '44PH.00', 'Total cholesterol measurement', NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, 5.2, NULL, NULL),
     (1, 1, '2024-03-14 10:22:00', '2024-03-14', '246..00', 'O/E - blood pressure reading', NULL, NULL, 142, 86, NULL, NULL, NULL, NULL, NULL, NULL, NULL),

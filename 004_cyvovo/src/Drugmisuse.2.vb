@@ -236,6 +236,8 @@ Partial Public Class Drugmisuse
         ' opening. The removed pages still exist as fields and can be added back.
         TabControl1.TabPages.Clear()
         TabControl1.Controls.Add(TabPage1)
+        ' Out of the tab order, the tab strip never takes the focus when the page holding the focused
+        ' control is cleared away (Mono fails there).
         TabControl1.TabStop = False
 
         'fill array titles
