@@ -341,6 +341,7 @@ Partial Public Class Drugmisuse
     Private Sub BtnChristo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnChristo.Click
         Dim christoForm As New FrmChristo
         christoForm.ShowDialog()
+        christoForm.Dispose() ' a dialog left to the finalizer crashes Mono as the program ends
     End Sub
 
     Private Sub LinkRecoveryPlan_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkRecoveryPlan.LinkClicked
@@ -696,6 +697,7 @@ Partial Public Class Drugmisuse
     Private Sub BtnPlan_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnPlan.Click
         Dim planForm As New FrmPlan
         planForm.ShowDialog()
+        planForm.Dispose() ' a dialog left to the finalizer crashes Mono as the program ends
     End Sub
 
     Private Sub BtnRegimeHist_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnRegimeHist.Click
@@ -704,6 +706,7 @@ Partial Public Class Drugmisuse
 
         HistArray.Add(RegimeHist)
         FrmHistGrid.ShowDialog()
+        FrmHistGrid.Dispose()
         HistArray.Clear()
     End Sub
 
