@@ -11,6 +11,7 @@
 #   VISION_FILED_OUT=DATA/filed.xml the file that filing appends each message to
 #   BROWSER_LOG=DATA/browser.log    the file that the browser stand-in appends each address to
 #   MONO_REGISTRY_PATH=DATA/registry  Mono's machine registry, where the browser is registered
+#   WORD_PRINT_OUT=DATA/printed.rtf   the file the Word stand-in prints to
 # It also sets LANG=en_GB.UTF-8 (and clears LC_ALL) and registers stubs/browser.sh as the web
 # browser in the Mono registry (HKEY_CLASSES_ROOT\http\shell\open\command).
 # A program not built yet is built first.
@@ -51,6 +52,9 @@ export VISION_STAFF_ID="${VISION_STAFF_ID-1}"
 export VISION_FILED_OUT="${VISION_FILED_OUT:-$data/filed.xml}"
 export BROWSER_LOG="${BROWSER_LOG:-$data/browser.log}"
 export MONO_REGISTRY_PATH="${MONO_REGISTRY_PATH:-$data/registry}"
+export WORD_PRINT_OUT="${WORD_PRINT_OUT:-$data/printed.rtf}"
+# The printer stand-in (stubs/printer), for the programs that print.
+export LD_LIBRARY_PATH="$stubs/printer/bin${LD_LIBRARY_PATH:+:$LD_LIBRARY_PATH}"
 # The templates write dates as dd/MM/yyyy and read day/month/year text.
 export LANG=en_GB.UTF-8
 unset LC_ALL

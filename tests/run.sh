@@ -9,5 +9,6 @@ scratch=$(mktemp -d)
 trap 'rm -rf "$scratch"' EXIT
 # The runner is the program the tests run in, so talrivik.ini is read beside its copy.
 cp -r "$runner" "$scratch/runner"
-export HOME="$scratch" MONO_REGISTRY_PATH="$scratch/registry" LANG=en_GB.UTF-8
+export HOME="$scratch" TMPDIR="$scratch" MONO_REGISTRY_PATH="$scratch/registry" LANG=en_GB.UTF-8
+export LD_LIBRARY_PATH="$PWD/stubs/printer/bin${LD_LIBRARY_PATH:+:$LD_LIBRARY_PATH}"
 xvfb-run -a mono "$scratch/runner/xunit.console.exe" tests/*/bin/Debug/*.Tests.dll -noshadow "$@"

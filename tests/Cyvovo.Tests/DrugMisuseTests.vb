@@ -250,6 +250,10 @@ Public Class DrugMisuseTests
         Christo.RadHealth1.Checked = True
         Christo.RadWorking0.Checked = True
         Assert.Equal("3", Christo.TxtScore.Text)
+        Dim Printed As String = Path.GetTempFileName
+        Environment.SetEnvironmentVariable("WORD_PRINT_OUT", Printed)
+        Answering(Sub() Christo.BtnSave.PerformClick())
+        Assert.Contains("{\*\bkmkstart Score}3{\*\bkmkend Score}", File.ReadAllText(Printed))
         Answering(Sub() Christo.BtnClose.PerformClick())
         Assert.Equal(1S, Template.RCChristo.Value)
         Assert.Equal("3", Template.RCChristo.vText)
