@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Reflection
 Imports RenneRio
 Imports Xunit
 
@@ -59,11 +58,6 @@ Public Class DrugMisuseTests
         Item.Check1.Checked = Ticked
     End Sub
 
-    Private Sub ClickNode(ByVal Key As String)
-        Dim Node As TreeNode = Template.TreeView1.Nodes.Find(Key, True)(0)
-        Template.TreeView1.GetType.GetMethod("OnNodeMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Template.TreeView1, New Object() {New TreeNodeMouseClickEventArgs(Node, MouseButtons.Left, 1, 0, 0)})
-    End Sub
-
     <Fact>
     Public Sub ChecklistShowsTheHistory()
         Open(Sub()
@@ -104,21 +98,21 @@ Public Class DrugMisuseTests
     Public Sub TreeRowsAndBackMoveBetweenPages()
         Open()
         ' Back with no screen chosen yet returns to the summary.
-        ClickNode("ES")
+        ClickNode(Template, "ES")
         Template.HistGridX.Select()
         Template.BtnNewPat.PerformClick()
         Template.BtnBack.PerformClick()
         Assert.Same(Template.TabPage2, Template.TabControl1.TabPages(0))
-        ClickNode("Immunisations")
+        ClickNode(Template, "Immunisations")
         Template.BtnImm.PerformClick()
         Assert.Same(Template.TabPage8, Template.TabControl1.TabPages(0))
         Template.BtnBack.Select()
         Template.BtnBack.PerformClick()
         Assert.Same(Template.TabPage7, Template.TabControl1.TabPages(0))
         ' A summary row opens its page while the grid has the focus.
-        ClickNode("Root")
+        ClickNode(Template, "Root")
         Template.HistGridX.Select()
-        Template.HistGridX.GetType.GetMethod("OnCellContentClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Template.HistGridX, New Object() {New DataGridViewCellEventArgs(1, 15)})
+        Raise(Template.HistGridX, "OnCellContentClick", New DataGridViewCellEventArgs(1, 15))
         Assert.Equal(1, Template.TabControl1.TabPages.Count)
         Assert.Same(Template.TabPage5, Template.TabControl1.TabPages(0))
         Template.DateTimePicker1.Value = #12/1/2026#
@@ -186,7 +180,7 @@ Public Class DrugMisuseTests
                  Regimes()
                  Entry(#12/4/2026#, "8B3U.", "Medication review due")
              End Sub)
-        ClickNode("Monitoring")
+        ClickNode(Template, "Monitoring")
         Dim Rows As New List(Of String)
         Using Reader As New Timer With {.Interval = 20}
             AddHandler Reader.Tick, Sub()

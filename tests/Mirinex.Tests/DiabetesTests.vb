@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Reflection
 Imports RenneRio
 Imports Xunit
 
@@ -41,18 +40,6 @@ Public Class DiabetesTests
         Row("BNFChapter") = Bnf
         Row("DrugName") = Drug
         Main.PrescribingHistory.Rows.Add(Row)
-    End Sub
-
-    ''' <summary>
-    ''' Raises a control's protected event method, as a click of a person would.
-    ''' </summary>
-    Private Shared Sub Raise(ByVal Target As Control, ByVal Method As String, ByVal Args As EventArgs)
-        Target.GetType.GetMethod(Method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Target, New Object() {Args})
-    End Sub
-
-    Private Sub ClickNode(ByVal Key As String)
-        Dim Node As TreeNode = Template.TreeView1.Nodes.Find(Key, True)(0)
-        Raise(Template.TreeView1, "OnNodeMouseClick", New TreeNodeMouseClickEventArgs(Node, MouseButtons.Left, 1, 0, 0))
     End Sub
 
     ''' <summary>
@@ -139,11 +126,11 @@ Public Class DiabetesTests
     <Fact>
     Public Sub TheTreeAndTheSummaryRowsOpenTheirPages()
         Open()
-        ClickNode("Trends")
+        ClickNode(Template, "Trends")
         Assert.Same(Template.TabPage2, Template.TabControl1.TabPages(0))
         Assert.StartsWith("Trends of blood pressure", Template.RTFnotes.Text)
         ' A summary row opens its page while the grid has the focus.
-        ClickNode("Root")
+        ClickNode(Template, "Root")
         Template.HistGridX.Select()
         Raise(Template.HistGridX, "OnCellContentClick", New DataGridViewCellEventArgs(1, 8))
         Assert.Equal(1, Template.TabControl1.TabPages.Count)
@@ -197,11 +184,11 @@ Public Class DiabetesTests
                  Script(#9/1/2026#, "02120000", "Atorvastatin 40mg tablets")
                  Script(#1/10/2022#, "06010202", "Metformin 500mg tablets")
              End Sub)
-        ClickNode("Obs")
+        ClickNode(Template, "Obs")
         Assert.Equal({CStr(#9/15/2026#) & "|Systolic blood pressure|152"}, RowsShownBy(Template.BtnObs).ToArray)
-        ClickNode("ACE")
+        ClickNode(Template, "ACE")
         Assert.Equal({CStr(#9/1/2026#) & "|Losartan 50mg tablets|", CStr(#3/1/2024#) & "|Ramipril 5mg capsules|"}, RowsShownBy(Template.BtnAces).ToArray)
-        ClickNode("Blood")
+        ClickNode(Template, "Blood")
         Assert.Equal({CStr(#9/1/2026#) & "|Atorvastatin 40mg tablets|"}, RowsShownBy(Template.BtnStatins).ToArray)
         Assert.Empty(Diabetes.HistArray)
     End Sub
@@ -212,7 +199,7 @@ Public Class DiabetesTests
         Environment.SetEnvironmentVariable("BROWSER_LOG", Log)
         Microsoft.Win32.Registry.ClassesRoot.CreateSubKey("http\shell\open\command").SetValue("", """" & Path.Combine(Repo, "stubs", "browser.sh") & """ ""%1""")
         Open()
-        ClickNode("Docs")
+        ClickNode(Template, "Docs")
         Dim Until As Date = Now.AddSeconds(10)
         Do While File.ReadAllText(Log) = "" And Now < Until
             Threading.Thread.Sleep(50)

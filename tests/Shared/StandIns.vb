@@ -1,6 +1,7 @@
 ' Shared by the test projects: the stand-in settings a test runs with, and a closer for the modal
 ' dialogs (message boxes) that the code under test shows.
 Imports System.IO
+Imports System.Reflection
 Imports System.Threading
 
 <Assembly: Xunit.CollectionBehavior(DisableTestParallelization:=True)>
@@ -67,6 +68,21 @@ Public Module StandIns
             Application.DoEvents()
             Thread.Sleep(10)
         Loop
+    End Sub
+
+    ''' <summary>
+    ''' Raises a control's protected event method, as a click of a person would.
+    ''' </summary>
+    Public Sub Raise(ByVal Target As Control, ByVal Method As String, ByVal Args As EventArgs)
+        Target.GetType.GetMethod(Method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Target, New Object() {Args})
+    End Sub
+
+    ''' <summary>
+    ''' Clicks the node of the template's tree that has this key.
+    ''' </summary>
+    Public Sub ClickNode(ByVal Template As RenneRio.FrmBlank, ByVal Key As String)
+        Dim Node As TreeNode = Template.TreeView1.Nodes.Find(Key, True)(0)
+        Raise(Template.TreeView1, "OnNodeMouseClick", New TreeNodeMouseClickEventArgs(Node, MouseButtons.Left, 1, 0, 0))
     End Sub
 
 End Module
