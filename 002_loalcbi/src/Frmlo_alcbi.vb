@@ -188,7 +188,14 @@ Partial Public Class Frmlo_alcbi
             Me.Close()
             Return
         End If
+        Me.Text = "(Alcohol BI) " & PatientName
         History.Show()
+    End Sub
+
+    Private Sub DateTimePicker1_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DateTimePicker1.ValueChanged
+        ' DateConsult is kept as day/month/year text; it is set first so that SetDates sees the new date.
+        DateConsult = Format(DateTimePicker1.Value, "dd/MM/yyyy")
+        SetDates()
     End Sub
 
     ''' <summary>
@@ -325,6 +332,9 @@ Partial Public Class Frmlo_alcbi
         TxtTotal.Text = Format(WeekUnits + DrinkUnits() * NumericPerWeek.Value, "0.#")
         RCDaily.vText = TextTotalDay.Text
         RCWeek.vText = TxtTotal.Text
+        ' A total of 0 (no drink chosen, or a wine strength that is not a number) files no consumption.
+        If TextTotalDay.Text = "0" Then RCDaily.Value = 0
+        If TxtTotal.Text = "0" Then RCWeek.Value = 0
     End Sub
 
     Private Sub BtnAnother_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnAnother.Click
@@ -339,6 +349,9 @@ Partial Public Class Frmlo_alcbi
     Private Sub BtnCalcultor2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnCalcultor2.Click
         RCDaily2.vText = TextTotalDay.Text
         RCWeek2.vText = TxtTotal.Text
+        ' The figures are filed under the Follow Up items only.
+        RCDaily.Value = 0
+        RCWeek.Value = 0
     End Sub
 
 #End Region

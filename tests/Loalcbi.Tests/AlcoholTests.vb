@@ -37,6 +37,7 @@ Public Class AlcoholTests
 
     <Fact>
     Public Sub OpensWithTheAlcoholHistoryNewestFirst()
+        Assert.Equal("(Alcohol BI) Alan Fenwick", Template.Text)
         Dim Grid As DataGridView = Find(Of DataGridView)("Histgrid")
         Assert.Equal("Alcohol consumption", Grid.Rows(0).Cells(1).Value)
         Assert.Equal(#6/10/2026#, Grid.Rows(0).Cells(0).Value)
@@ -115,6 +116,11 @@ Public Class AlcoholTests
 
     <Fact>
     Public Sub UnitsAddUpForTwoDrinks()
+        ' With no drink chosen the total is 0 and no consumption is ticked.
+        Click("BtnTotal")
+        Assert.Equal("0", Find(Of TextBox)("TxtTotal").Text)
+        Assert.Equal(0, Find(Of RCvalue)("RCDaily").Value)
+        Assert.Equal(0, Find(Of RCvalue)("RCWeek").Value)
         TwoDrinks()
         Assert.True(Find(Of ComboBox)("CboWMeasure").Visible)
         Assert.False(Find(Of ComboBox)("CboBMeasure").Visible)
@@ -126,6 +132,9 @@ Public Class AlcoholTests
         Click("BtnCalcultor2")
         Assert.Equal("12.2", Find(Of RCvalue)("RCDaily2").vText)
         Assert.Equal("32", Find(Of RCvalue)("RCWeek2").vText)
+        ' Copied to the Follow Up page, the figures are filed there only.
+        Assert.Equal(0, Find(Of RCvalue)("RCDaily").Value)
+        Assert.Equal(0, Find(Of RCvalue)("RCWeek").Value)
     End Sub
 
     <Fact>
@@ -139,6 +148,7 @@ Public Class AlcoholTests
 
     <Fact>
     Public Sub SavingFilesTheTickedItemsWithTheirUnits()
+        Template.DateTimePicker1.Value = #12/1/2026#
         TwoDrinks()
         Find(Of RCvalue)("RCBI").Value = 1
         Find(Of RCvalue)("RCFollowup").Value = 1
@@ -151,6 +161,9 @@ Public Class AlcoholTests
         For Each Code As String In {"9k1A.00", "9k1B.00", "1361.00"}
             Assert.Contains("<read_code>" & Code & "</read_code>", Message)
         Next
+        Dim EventDates = Text.RegularExpressions.Regex.Matches(Message, "EVENTDATE</name>\s*<value>([^<]*)<")
+        Assert.Equal(5, EventDates.Count)
+        Assert.All(EventDates.Cast(Of Text.RegularExpressions.Match), Sub(EventDate) Assert.Equal("01/12/2026", EventDate.Groups(1).Value))
     End Sub
 
 End Class
