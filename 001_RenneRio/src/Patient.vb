@@ -205,8 +205,8 @@ Public Class Patient
     End Function
 
     ''' <summary>
-    ''' This has no Implements clause, so it can only be reached through a RenneRio.Patient
-    ''' reference, not through NewGpass.Patient.
+    ''' It implements NewGpass.Patient.ClinicalEventsLite, so it is also reached through a
+    ''' NewGpass.Patient reference, as gpasscode's history load does.
     ''' </summary>
     Public Function ClinicalEventsLite() As NewGpass.IGPASSCollection Implements NewGpass.Patient.ClinicalEventsLite
         Return Nothing

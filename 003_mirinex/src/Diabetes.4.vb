@@ -520,7 +520,7 @@ Partial Public Class Diabetes
 
     Private Sub addToCholchart(ByVal CholString As String, ByVal CholDate As Date)
         Dim x As Integer
-        Dim CholScore As Integer = 0
+        Dim CholScore As Double = 0
         ' Extract numeric chol score
         If IsNumeric(CholString) Then
             CholScore = Val(CholString)

@@ -107,7 +107,7 @@ Public Class DiabetesTests
                  Entry(#2/20/2024#, "42W5.", "Haemoglobin A1c level - IFCC standardised", "58")
                  Entry(#9/15/2026#, "42W5.", "Haemoglobin A1c level - IFCC standardised", "64")
                  Entry(#10/1/2026#, "42W4.", "HbA1c - diabetic control", "7")
-                 Entry(#2/20/2024#, "44PH.", "Total cholesterol measurement", "6")
+                 Entry(#2/20/2024#, "44PH.", "Total cholesterol measurement", "5.2")
                  Entry(#9/15/2026#, "44OE.", "Plasma total cholesterol level", "4")
              End Sub)
         ' A date with systolic alone is left out of the BP chart.
@@ -120,7 +120,7 @@ Public Class DiabetesTests
         Assert.Equal(New String() {CStr(#2/20/2024#), "58", "59"}, {HbA1c(0, 0), HbA1c(0, 1), HbA1c(0, 2)})
         Assert.Equal(New String() {CStr(#9/15/2026#), "64"}, {HbA1c(1, 0), HbA1c(1, 1)})
         Dim Cholesterol(,) As String = Template.CholesterolChart.ChartData
-        Assert.Equal(New String() {"6", "4"}, {Cholesterol(0, 1), Cholesterol(1, 1)})
+        Assert.Equal(New String() {"5.2", "4"}, {Cholesterol(0, 1), Cholesterol(1, 1)})
     End Sub
 
     <Fact>
