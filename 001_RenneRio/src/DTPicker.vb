@@ -44,7 +44,9 @@ Public Class DTPicker
         ' background erase never runs and the control shows the stored colour.
         If m.Msg = &H14 Then  ' respond to the WM_ERASEBKGND message
             Dim panel As Graphics = Graphics.FromHdc(m.WParam)  ' get the target DC passed with the message
-            panel.FillRectangle(New SolidBrush(_BackColor), ClientRectangle)  ' fill the entire control
+            Using fill As New SolidBrush(_BackColor)
+                panel.FillRectangle(fill, ClientRectangle)  ' fill the entire control
+            End Using
             panel.Dispose()
             Return
         End If
