@@ -91,6 +91,8 @@ Friend Class FrmComboPopUp
         CCmboStartDate = Me.DTPicker1.Value.Date
         CCmboExtension = Me.Text1.Text
         CCmboNumValue = Me.TxtValue.Text
+        CCmboPriority = CmboPriority
+        CCmboEpisodeType = CmboEpisodeType
 
         If Main.ClinicalSystem = 1 Then
             If CmboGPPriority.SelectedIndex = 0 Then CCmboPriority = 2
