@@ -20,7 +20,7 @@ Public Class InformationBox
         Me.Button1.Location = New System.Drawing.Point(169, Me.LblBody.Bottom + Gap)
 
         ' The form's size limits clamp this to 150–400.
-        Me.Height = Me.Button1.Bottom + Gap
+        Me.ClientSize = New System.Drawing.Size(Me.ClientSize.Width, Me.Button1.Bottom + Gap)
     End Sub
 
     Private Sub Button1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button1.Click
