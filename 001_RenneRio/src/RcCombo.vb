@@ -70,9 +70,9 @@ Partial Public Class RcCombo
 		F.Text1.Text = StrExtension
 		F.LblDescription.Text = StrDescription
 		F.TxtHidden.Text = StrHiddenExtension
-		' The stored date is used only when it is after 1900 and the combo shows selected text.
+		' The stored date is used only when it is after 1900 and the combo shows text.
 		' Otherwise the consultation date is used.
-		If dStartdate > #1/1/1900# And ComboBox1.SelectedText <> "" Then
+		If dStartdate > #1/1/1900# And ComboBox1.Text <> "" Then
 			F.DTPicker1.Value = dStartdate
 		Else
 			F.DTPicker1.Value = DateConsult
@@ -170,6 +170,7 @@ Partial Public Class RcCombo
 		Next
 
 		F.ShowDialog()
+		F.Dispose()
 
         ' The popup's results are read from ModCombo's shared fields, not from F, and are taken
         ' however the dialog was closed.
