@@ -67,9 +67,11 @@ Public Module Vision
             response = objFiling.ParsePatient(xmlCon, patientId, xmlStr)
             ' An empty reply from ParsePatient is treated as no patient found.
             If xmlStr = "" Then
+                objVision.Logout()
                 Return Nothing
             End If
         Else
+            objVision.Logout()
             Return Nothing
         End If
 
@@ -84,6 +86,7 @@ Public Module Vision
         ' rather than Nothing.
         If oDomdoc.parseError.reason <> "" Then
             MsgBox(oDomdoc.parseError.reason)
+            objVision.Logout()
             Return pPatient
         End If
 
@@ -541,6 +544,7 @@ Public Module Vision
 
 
         'Prescribing
+        Try
 
         If Main.Prescriptions = True And Main.Repeats = False Then
 
@@ -764,6 +768,7 @@ Public Module Vision
 
 
             'Load telephone number of main health professional
+            If PracticeID <> "" Then
             rsMasterQ = New ADODB.Recordset
 
             ' Practice phones are found by the practice entity_id with master_ty 61 and category
@@ -788,12 +793,14 @@ Public Module Vision
             End While
 
             rsMasterQ.Close()
+            End If
 
         End If
 
-
-        ' Disconnect from the Vision Database
-        adConnection.Close()
+        Finally
+            ' Disconnect from the Vision Database
+            adConnection.Close()
+        End Try
 
 
     End Sub
@@ -854,7 +861,9 @@ Public Module Vision
         Else
             Problem &= " BAD Date of birth"
             MessageText = Problem
+            MsgBox(MessageText)
             savefile = Nothing
+            objVision.Logout()
             Exit Sub
         End If
 
