@@ -179,6 +179,9 @@ Friend Class FrmPopUp
         CRCStartDate = DTPicker1.Value.Date
         CRCExtension = Text1.Text
         CRCNumValue = TxtValue.Text
+        CRCPriority = RCPriority
+        CRCQualValue = RCQualValue
+        CRCEpisodeType = RCEpisodeType
 
         If ClinicalSystem = 1 Then
             If CmboGPPriority.SelectedIndex = 0 Then
