@@ -81,7 +81,11 @@ Public Module gpasscode
             Dim reg As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser
             Dim regKey As Microsoft.Win32.RegistryKey
             regKey = reg.CreateSubKey("talrivik")
-            regKey.SetValue(gUser.UserID, name)
+            Try
+                regKey.SetValue(gUser.UserID, name)
+            Finally
+                regKey.Close()
+            End Try
 
 
         Catch
@@ -517,31 +521,30 @@ Public Module gpasscode
                             ' drug name, case-sensitive. The first matching branch wins, and
                             ' unmatched names fall back to the code with its dots removed.
                             If pres.BNFCode = "00.00.00.0" Then
-                                ' Every Substring in a condition is evaluated, because Or does not
-                                ' short-circuit. A drug name shorter than any tested prefix
-                                ' therefore throws, and the outer Catch drops the whole
-                                ' prescription.
-                                If pres.DrugName.Substring(0, 8) = "Warfarin" Then
+                                ' Every prefix test in a condition is evaluated, because Or does not
+                                ' short-circuit. A drug name shorter than a tested prefix simply
+                                ' does not match that prefix.
+                                If pres.DrugName.StartsWith("Warfarin", StringComparison.Ordinal) Then
                                     sscode = "0208020"
-                                ElseIf pres.DrugName.Substring(0, 11) = "Balsalazide" Or pres.DrugName.Substring(0, 8) = "Colazide" Or pres.DrugName.Substring(0, 13) = "Sulfasalazine" Or pres.DrugName.Substring(0, 11) = "Salazopyrin" Or pres.DrugName.Substring(0, 10) = "Mesalazine" Or pres.DrugName.Substring(0, 6) = "Asacol" Or pres.DrugName.Substring(0, 6) = "Ipocol" Or pres.DrugName.Substring(0, 6) = "Mesren" Or pres.DrugName.Substring(0, 7) = "Pentasa" Or pres.DrugName.Substring(0, 8) = "Mezavant" Or pres.DrugName.Substring(0, 8) = "Salofalk" Then
+                                ElseIf pres.DrugName.StartsWith("Balsalazide", StringComparison.Ordinal) Or pres.DrugName.StartsWith("Colazide", StringComparison.Ordinal) Or pres.DrugName.StartsWith("Sulfasalazine", StringComparison.Ordinal) Or pres.DrugName.StartsWith("Salazopyrin", StringComparison.Ordinal) Or pres.DrugName.StartsWith("Mesalazine", StringComparison.Ordinal) Or pres.DrugName.StartsWith("Asacol", StringComparison.Ordinal) Or pres.DrugName.StartsWith("Ipocol", StringComparison.Ordinal) Or pres.DrugName.StartsWith("Mesren", StringComparison.Ordinal) Or pres.DrugName.StartsWith("Pentasa", StringComparison.Ordinal) Or pres.DrugName.StartsWith("Mezavant", StringComparison.Ordinal) Or pres.DrugName.StartsWith("Salofalk", StringComparison.Ordinal) Then
                                     sscode = "0105000"
-                                ElseIf pres.DrugName.Substring(0, 10) = "Amiodarone" Or pres.DrugName.Substring(0, 9) = "Cordarone" Then
+                                ElseIf pres.DrugName.StartsWith("Amiodarone", StringComparison.Ordinal) Or pres.DrugName.StartsWith("Cordarone", StringComparison.Ordinal) Then
                                     sscode = "0203020"
-                                ElseIf pres.DrugName.Substring(0, 11) = "Amisulpride" Or pres.DrugName.Substring(0, 6) = "Solian" Or pres.DrugName.Substring(0, 12) = "Aripiprazole" Or pres.DrugName.Substring(0, 7) = "Abilify" Or pres.DrugName.Substring(0, 10) = "Olanzapine" Or pres.DrugName.Substring(0, 7) = "Zyprexa" Or pres.DrugName.Substring(0, 10) = "Quetiapine" Or pres.DrugName.Substring(0, 8) = "Seroquel" Or pres.DrugName.Substring(0, 11) = "Risperidone" Or pres.DrugName.Substring(0, 9) = "Risperdal" Or pres.DrugName.Substring(0, 8) = "Zotepine" Or pres.DrugName.Substring(0, 8) = "Zoleptil" Then
+                                ElseIf pres.DrugName.StartsWith("Amisulpride", StringComparison.Ordinal) Or pres.DrugName.StartsWith("Solian", StringComparison.Ordinal) Or pres.DrugName.StartsWith("Aripiprazole", StringComparison.Ordinal) Or pres.DrugName.StartsWith("Abilify", StringComparison.Ordinal) Or pres.DrugName.StartsWith("Olanzapine", StringComparison.Ordinal) Or pres.DrugName.StartsWith("Zyprexa", StringComparison.Ordinal) Or pres.DrugName.StartsWith("Quetiapine", StringComparison.Ordinal) Or pres.DrugName.StartsWith("Seroquel", StringComparison.Ordinal) Or pres.DrugName.StartsWith("Risperidone", StringComparison.Ordinal) Or pres.DrugName.StartsWith("Risperdal", StringComparison.Ordinal) Or pres.DrugName.StartsWith("Zotepine", StringComparison.Ordinal) Or pres.DrugName.StartsWith("Zoleptil", StringComparison.Ordinal) Then
                                     sscode = "0402010"
-                                ElseIf pres.DrugName.Substring(0, 16) = "Cyclophosphamide" Then
+                                ElseIf pres.DrugName.StartsWith("Cyclophosphamide", StringComparison.Ordinal) Then
                                     sscode = "0801010"
-                                ElseIf pres.DrugName.Substring(0, 14) = "Mercaptopurine" Or pres.DrugName.Substring(0, 11) = "Puri-Nethol" Or pres.DrugName.Substring(0, 12) = "Methotrexate" Then
+                                ElseIf pres.DrugName.StartsWith("Mercaptopurine", StringComparison.Ordinal) Or pres.DrugName.StartsWith("Puri-Nethol", StringComparison.Ordinal) Or pres.DrugName.StartsWith("Methotrexate", StringComparison.Ordinal) Then
                                     sscode = "0801030"
-                                ElseIf pres.DrugName.Substring(0, 12) = "Azathioprine" Or pres.DrugName.Substring(0, 6) = "Imuran" Or pres.DrugName.Substring(0, 13) = "Mycophenolate" Or pres.DrugName.Substring(0, 8) = "CellCept" Or pres.DrugName.Substring(0, 8) = "Myfortic" Or pres.DrugName.Substring(0, 12) = "Mycophenolic" Then
+                                ElseIf pres.DrugName.StartsWith("Azathioprine", StringComparison.Ordinal) Or pres.DrugName.StartsWith("Imuran", StringComparison.Ordinal) Or pres.DrugName.StartsWith("Mycophenolate", StringComparison.Ordinal) Or pres.DrugName.StartsWith("CellCept", StringComparison.Ordinal) Or pres.DrugName.StartsWith("Myfortic", StringComparison.Ordinal) Or pres.DrugName.StartsWith("Mycophenolic", StringComparison.Ordinal) Then
                                     sscode = "0802010"
-                                ElseIf pres.DrugName.Substring(0, 11) = "Ciclosporin" Or pres.DrugName.Substring(0, 11) = "Cyclosporin" Or pres.DrugName.Substring(0, 6) = "Neoral" Or pres.DrugName.Substring(0, 9) = "Sandimmum" Or pres.DrugName.Substring(0, 10) = "Tacrolimus" Or pres.DrugName.Substring(0, 7) = "Prograf" Then
+                                ElseIf pres.DrugName.StartsWith("Ciclosporin", StringComparison.Ordinal) Or pres.DrugName.StartsWith("Cyclosporin", StringComparison.Ordinal) Or pres.DrugName.StartsWith("Neoral", StringComparison.Ordinal) Or pres.DrugName.StartsWith("Sandimmum", StringComparison.Ordinal) Or pres.DrugName.StartsWith("Tacrolimus", StringComparison.Ordinal) Or pres.DrugName.StartsWith("Prograf", StringComparison.Ordinal) Then
                                     sscode = "0802020"
-                                ElseIf pres.DrugName.Substring(0, 15) = "Interferon Beta" Or pres.DrugName.Substring(0, 6) = "Avonex" Or pres.DrugName.Substring(0, 5) = "Rebif" Or pres.DrugName.Substring(0, 9) = "Betaferon" Or pres.DrugName.Substring(0, 7) = "Extavia" Then
+                                ElseIf pres.DrugName.StartsWith("Interferon Beta", StringComparison.Ordinal) Or pres.DrugName.StartsWith("Avonex", StringComparison.Ordinal) Or pres.DrugName.StartsWith("Rebif", StringComparison.Ordinal) Or pres.DrugName.StartsWith("Betaferon", StringComparison.Ordinal) Or pres.DrugName.StartsWith("Extavia", StringComparison.Ordinal) Then
                                     sscode = "0802040"
-                                ElseIf pres.DrugName.Substring(0, 11) = "Darbepoetin" Or pres.DrugName.Substring(0, 7) = "Aranesp" Then
+                                ElseIf pres.DrugName.StartsWith("Darbepoetin", StringComparison.Ordinal) Or pres.DrugName.StartsWith("Aranesp", StringComparison.Ordinal) Then
                                     sscode = "0901030"
-                                ElseIf pres.DrugName.Substring(0, 9) = "Auranofin" Or pres.DrugName.Substring(0, 7) = "Ridaura" Or pres.DrugName.Substring(0, 21) = "Sodium aurothiomalate" Or pres.DrugName.Substring(0, 9) = "Myocrisin" Or pres.DrugName.Substring(0, 13) = "Penicillamine" Or pres.DrugName.Substring(0, 9) = "Distamine" Or pres.DrugName.Substring(0, 18) = "Hydroxychloroquine" Or pres.DrugName.Substring(0, 9) = "Plaquenil" Or pres.DrugName.Substring(0, 11) = "Leflunomide" Or pres.DrugName.Substring(0, 5) = "Arava" Then
+                                ElseIf pres.DrugName.StartsWith("Auranofin", StringComparison.Ordinal) Or pres.DrugName.StartsWith("Ridaura", StringComparison.Ordinal) Or pres.DrugName.StartsWith("Sodium aurothiomalate", StringComparison.Ordinal) Or pres.DrugName.StartsWith("Myocrisin", StringComparison.Ordinal) Or pres.DrugName.StartsWith("Penicillamine", StringComparison.Ordinal) Or pres.DrugName.StartsWith("Distamine", StringComparison.Ordinal) Or pres.DrugName.StartsWith("Hydroxychloroquine", StringComparison.Ordinal) Or pres.DrugName.StartsWith("Plaquenil", StringComparison.Ordinal) Or pres.DrugName.StartsWith("Leflunomide", StringComparison.Ordinal) Or pres.DrugName.StartsWith("Arava", StringComparison.Ordinal) Then
                                     sscode = "1001030"
                                 Else : sscode = pres.BNFCode.Replace(".", "")
                                 End If
@@ -623,7 +626,11 @@ Public Module gpasscode
         Dim reg As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser
         Dim regKey As Microsoft.Win32.RegistryKey
         regKey = reg.CreateSubKey("talrivik")
-        regKey.SetValue(gUser.UserID, flag)
+        Try
+            regKey.SetValue(gUser.UserID, flag)
+        Finally
+            regKey.Close()
+        End Try
 
 
     End Sub
