@@ -265,6 +265,7 @@ Partial Public Class Diabetes
                 End Try
 
         End Select
+        LinkProc.Dispose()
 
     End Sub
 
