@@ -61,6 +61,7 @@ Partial Public Class Diabetes
             SCIUrl = SCIKey.GetValue(SCIReg & "SCIurl", "https://scidc.example/region/scidc")
             SCIPass = SCIKey.GetValue(SCIReg & "SCIPass", "")
             SCIPractice = SCIKey.GetValue(SCIReg & "SCIPractice", "")
+            SCIKey.Close()
             ' The password is passed through Main.SimpleCrypt before use, so SCIPass never keeps
             ' the raw registry text.
             SCIPass = Main.SimpleCrypt(SCIPass)
