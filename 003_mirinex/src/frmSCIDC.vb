@@ -142,7 +142,7 @@ Public Class frmSCIDC
                         ' Splitting on quotes leaves the content value at index 3. For example,
                         ' <meta name="chi" content="0101011234" gives "<meta name=", "chi", "
                         ' content=", "0101011234". Converting to Double drops the leading zero.
-                        If strResult(i).ToLower.Contains("chi") Then
+                        If strResult(i).ToLower.Contains("name=""chi""") Then
                             Dim CHIarray() As String
                             CHIarray = Split(strResult(i), """")
 
