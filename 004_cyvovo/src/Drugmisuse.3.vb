@@ -592,7 +592,7 @@ Partial Public Class Drugmisuse
         ' These rows are read straight from startdate, without the DateRecorded fallback applied
         ' in the main loop.
         If FoundOff.Length > 0 Then
-            LastOff = FoundOff(0).Item("startdate")
+            If IsDBNull(FoundOff(0).Item("startdate")) = False Then LastOff = FoundOff(0).Item("startdate")
 
         End If
 
@@ -603,6 +603,7 @@ Partial Public Class Drugmisuse
         ' CurrentlyOn is True and FurthestOn ends at day 30. With no off rows, LastOff keeps the
         ' Date default, no on row is older, and every on row counts.
         For Each ROW In FoundRows
+            If IsDBNull(ROW.Item("startdate")) = True Then Continue For
             LastOn = ROW.Item("startdate")
             If LastOn < LastOff Then Exit For
             CurrentlyOn = True
