@@ -264,6 +264,8 @@ Partial Public Class Drugmisuse
         End Try
     End Sub
 
+    Private AntigPCRChanged As Boolean = False
+
     ''' <summary>
     ''' Antigflag stays True until both values are 0. A change from one result straight to the other
     ''' is not re-evaluated unless both pass through 0 first.
@@ -296,6 +298,7 @@ Partial Public Class Drugmisuse
                 'Hep B Surface Antigen negative
                 GetStatus(RCPCR, LblDefault)
                 ChangeStatus("Fail", RCPCR, LblDefault)
+                AntigPCRChanged = True
             End If
             Antigflag = True
         End If
@@ -311,8 +314,9 @@ Partial Public Class Drugmisuse
                     ChangeStatus("Back", RCReferral, LblDefault)
                 End If
                 DoAntig = False
-            Else
+            ElseIf AntigPCRChanged Then
                 ChangeStatus("Back", RCPCR, LblDefault)
+                AntigPCRChanged = False
             End If
             Antigflag = False
         End If
@@ -680,7 +684,7 @@ Partial Public Class Drugmisuse
 
         startinfo.WindowStyle = ProcessWindowStyle.Normal
         Try
-            startinfo.Arguments = "http://www.docs-vendor.example/Trusts/Region/documentation/Guidance_for_Immunisation_Hapatitis_A _B.pdf"
+            startinfo.Arguments = "http://www.docs-vendor.example/Trusts/Region/documentation/Guidance_for_Immunisation_Hapatitis_A%20_B.pdf"
             myprocess.StartInfo = startinfo
             myprocess.Start()
             myprocess.WaitForInputIdle()
