@@ -28,6 +28,8 @@ Partial Public Class Drugmisuse
             SetForegroundWindow(oProc.MainWindowHandle)
         Catch ex As Exception
 
+        Finally
+            oProc.Dispose()
         End Try
     End Sub
 
