@@ -206,10 +206,10 @@ Public Class FrmChristo
         BtnSave.Enabled = False
         BtnClose.Enabled = False
         Dim Christopath As String
+        Dim oChristoWord As Word.Application = Nothing 'Word Application
         Try 'Create an instance of Microsoft Word
-            Dim oChristoWord As Word.Application 'Word Application
             ' CreateObject starts a new Word process through COM, so Word must be installed. The
-            ' Quit at the end of the Try is what ends that process.
+            ' Quit at the end of the Try, or in the Catch after a failure, ends that process.
             oChristoWord = CreateObject("Word.Application") 'Open As Object
             'We have to use a temp file as proc merge is unsupported
             Christopath = Drugmisuse.extractresource("christo.doc", My.Resources.lo_christo_template)
@@ -245,7 +245,7 @@ Public Class FrmChristo
                 ' After GoTo the selection covers the bookmark, so the formatting below lands on
                 ' whatever text that bookmark spans in the template.
                 oChristoWord.Selection.GoTo(What:=Word.WdGoToItem.wdGoToBookmark, Name:="Social0")
-                oChristoWord.Selection.Font.StrikeThrough = True
+                oChristoWord.Selection.Font.Bold = True
                 oChristoWord.Selection.Font.Color = Word.WdColor.wdColorBlack
 
                 oChristoWord.Visible = False
@@ -456,6 +456,12 @@ Public Class FrmChristo
         Catch ex As Exception
             ' Any failure, such as Word being absent or a bookmark not found, shows the full
             ' exception. The score below is still recorded and the form still closes.
+            If oChristoWord IsNot Nothing Then
+                Try
+                    oChristoWord.Application.Quit()
+                Catch
+                End Try
+            End If
             MsgBox(ex.ToString)
         End Try
 
@@ -494,8 +500,8 @@ Public Class FrmChristo
             Situation = False
         End If
         Dim Christopath As String
+        Dim oChristoWord As Word.Application = Nothing 'Word Application
         Try 'Create an instance of Microsoft Word
-            Dim oChristoWord As Word.Application 'Word Application
             oChristoWord = CreateObject("Word.Application") 'Open As Object
             'We have to use a temp file as proc merge is unsupported
             Christopath = Drugmisuse.extractresource("christo.doc", My.Resources.lo_christo_template)
@@ -521,7 +527,7 @@ Public Class FrmChristo
             'The following code highlights a selected question's answer.
             If qSocial = "0" Then
                 oChristoWord.Selection.GoTo(What:=Word.WdGoToItem.wdGoToBookmark, Name:="Social0")
-                oChristoWord.Selection.Font.StrikeThrough = True
+                oChristoWord.Selection.Font.Bold = True
                 oChristoWord.Selection.Font.Color = Word.WdColor.wdColorBlack
 
                 oChristoWord.Visible = False
@@ -725,10 +731,22 @@ Public Class FrmChristo
                 End If
             Catch
             End Try
+            MsgBox("The file has been sent to the printer.")
         Catch ex As Exception
+            If oChristoWord IsNot Nothing Then
+                Try
+                    oChristoWord.Application.Quit()
+                Catch
+                End Try
+            End If
+            Try
+                If File.Exists(Christopath) Then
+                    File.Delete(Christopath)
+                End If
+            Catch
+            End Try
             MsgBox(ex.ToString)
         End Try
-        MsgBox("The file has been sent to the printer.")
         BtnSave.Enabled = True
         BtnClose.Enabled = True
         ' Scrolls to the bottom placeholder so the buttons are back in view after the message.

@@ -2,7 +2,7 @@
 ' CreateObject("Word.Application") and the types of Microsoft.Office.Interop.Word. Only the
 ' members that code calls are here. A document is an RTF file whose named bookmarks are written
 ' {\*\bkmkstart Name}...{\*\bkmkend Name}: Selection.GoTo selects what a bookmark holds, TypeText
-' replaces the selection, Font.Bold/StrikeThrough/Color format it, Document.Save writes the
+' replaces the selection, Font.Bold/Color format it, Document.Save writes the
 ' document back to its file and PrintOut writes it to the file named by the setting
 ' WORD_PRINT_OUT (the stand-in's printer; nothing is printed when it is unset).
 Option Strict On
@@ -201,7 +201,7 @@ Namespace Microsoft.Office.Interop.Word
     Public Class Font
 
         Private ReadOnly Owner As Application
-        Private IsBold, IsStruck As Boolean
+        Private IsBold As Boolean
         Private Colour As WdColor
 
         Friend Sub New(ByVal Owner As Application)
@@ -215,16 +215,6 @@ Namespace Microsoft.Office.Interop.Word
             Set(ByVal Value As Boolean)
                 IsBold = Value
                 Owner.Active.Format(If(Value, "\b", "\b0"))
-            End Set
-        End Property
-
-        Public Property StrikeThrough As Boolean
-            Get
-                Return IsStruck
-            End Get
-            Set(ByVal Value As Boolean)
-                IsStruck = Value
-                Owner.Active.Format(If(Value, "\strike", "\strike0"))
             End Set
         End Property
 
