@@ -104,22 +104,22 @@ Public Class FrmPlan
         Assessor = TxtAssessor.Text
         PlanDate = DTPickerPlan.Value.Date
         CHI = TxtCHI.Text
-        If TxtAim1.Text <> "" Then t_Aim1 = TxtAim1.Text
-        If TxtProblem1.Text <> "" Then t_Problem1 = TxtProblem1.Text
-        If TxtObjective1.Text <> "" Then t_Objective1 = TxtObjective1.Text
-        If TxtDiscuss1.Text <> "" Then t_Discuss1 = TxtDiscuss1.Text
-        If TxtAim2.Text <> "" Then t_Aim2 = TxtAim2.Text
-        If TxtProblem2.Text <> "" Then t_Problem2 = TxtProblem2.Text
-        If TxtObjective2.Text <> "" Then t_Objective2 = TxtObjective2.Text
-        If TxtDiscuss2.Text <> "" Then t_Discuss2 = TxtDiscuss2.Text
-        If TxtAim3.Text <> "" Then t_Aim3 = TxtAim3.Text
-        If TxtProblem3.Text <> "" Then t_Problem3 = TxtProblem3.Text
-        If TxtObjective3.Text <> "" Then t_Objective3 = TxtObjective3.Text
-        If TxtDiscuss3.Text <> "" Then t_Discuss3 = TxtDiscuss3.Text
-        If TxtAim4.Text <> "" Then t_Aim4 = TxtAim4.Text
-        If TxtProblem4.Text <> "" Then t_Problem4 = TxtProblem4.Text
-        If TxtObjective4.Text <> "" Then t_Objective4 = TxtObjective4.Text
-        If TxtDiscuss4.Text <> "" Then t_Discuss4 = TxtDiscuss4.Text
+        t_Aim1 = TxtAim1.Text
+        t_Problem1 = TxtProblem1.Text
+        t_Objective1 = TxtObjective1.Text
+        t_Discuss1 = TxtDiscuss1.Text
+        t_Aim2 = TxtAim2.Text
+        t_Problem2 = TxtProblem2.Text
+        t_Objective2 = TxtObjective2.Text
+        t_Discuss2 = TxtDiscuss2.Text
+        t_Aim3 = TxtAim3.Text
+        t_Problem3 = TxtProblem3.Text
+        t_Objective3 = TxtObjective3.Text
+        t_Discuss3 = TxtDiscuss3.Text
+        t_Aim4 = TxtAim4.Text
+        t_Problem4 = TxtProblem4.Text
+        t_Objective4 = TxtObjective4.Text
+        t_Discuss4 = TxtDiscuss4.Text
 
 
         ' Both buttons are disabled so a second click cannot start another Word instance while
@@ -128,11 +128,13 @@ Public Class FrmPlan
         BtnSave.Enabled = False
         BtnClose.Enabled = False
 
+        Dim oWord As Word.Application = Nothing
+        Dim oDoc As Word.Document = Nothing
         Try
             ' Each click starts its own Word instance, and Quit below ends it.
-            Dim oWord As Word.Application = CType(CreateObject("Word.Application"), Word.Application)
+            oWord = CType(CreateObject("Word.Application"), Word.Application)
             Dim filename As String = Drugmisuse.extractresource("recovery_plan.doc", My.Resources.lo_recovery_plan_template)
-            Dim oDoc As Word.Document = oWord.Documents.Open(filename)
+            oDoc = oWord.Documents.Open(filename)
 
             oWord.Visible = False                           'ensure it is hidden from the user
 
@@ -251,12 +253,18 @@ Public Class FrmPlan
                 MsgBox("This file has already been attached.")
             End If
 
-            'close the document and tidy up
-            oDoc.Close(False)
-            oWord.Application.Quit()
-
         Catch ex As Exception
             MsgBox(ex.ToString)
+        Finally
+            'close the document and tidy up
+            Try
+                If oDoc IsNot Nothing Then oDoc.Close(False)
+            Catch
+            End Try
+            Try
+                If oWord IsNot Nothing Then oWord.Application.Quit()
+            Catch
+            End Try
         End Try
 
         ' Only row 1 decides completion. A plan with text in rows 2 to 4 alone does not set
@@ -288,28 +296,31 @@ Public Class FrmPlan
         PlanDate = DTPickerPlan.Value.Date
         CHI = TxtCHI.Text
 
-        If TxtAim1.Text <> "" Then t_Aim1 = TxtAim1.Text
-        If TxtProblem1.Text <> "" Then t_Problem1 = TxtProblem1.Text
-        If TxtObjective1.Text <> "" Then t_Objective1 = TxtObjective1.Text
-        If TxtDiscuss1.Text <> "" Then t_Discuss1 = TxtDiscuss1.Text
-        If TxtAim2.Text <> "" Then t_Aim2 = TxtAim2.Text
-        If TxtProblem2.Text <> "" Then t_Problem2 = TxtProblem2.Text
-        If TxtObjective2.Text <> "" Then t_Objective2 = TxtObjective2.Text
-        If TxtDiscuss2.Text <> "" Then t_Discuss2 = TxtDiscuss2.Text
-        If TxtAim3.Text <> "" Then t_Aim3 = TxtAim3.Text
-        If TxtProblem3.Text <> "" Then t_Problem3 = TxtProblem3.Text
-        If TxtObjective3.Text <> "" Then t_Objective3 = TxtObjective3.Text
-        If TxtDiscuss3.Text <> "" Then t_Discuss3 = TxtDiscuss3.Text
-        If TxtAim4.Text <> "" Then t_Aim4 = TxtAim4.Text
-        If TxtProblem4.Text <> "" Then t_Problem4 = TxtProblem4.Text
-        If TxtObjective4.Text <> "" Then t_Objective4 = TxtObjective4.Text
-        If TxtDiscuss4.Text <> "" Then t_Discuss4 = TxtDiscuss4.Text
+        t_Aim1 = TxtAim1.Text
+        t_Problem1 = TxtProblem1.Text
+        t_Objective1 = TxtObjective1.Text
+        t_Discuss1 = TxtDiscuss1.Text
+        t_Aim2 = TxtAim2.Text
+        t_Problem2 = TxtProblem2.Text
+        t_Objective2 = TxtObjective2.Text
+        t_Discuss2 = TxtDiscuss2.Text
+        t_Aim3 = TxtAim3.Text
+        t_Problem3 = TxtProblem3.Text
+        t_Objective3 = TxtObjective3.Text
+        t_Discuss3 = TxtDiscuss3.Text
+        t_Aim4 = TxtAim4.Text
+        t_Problem4 = TxtProblem4.Text
+        t_Objective4 = TxtObjective4.Text
+        t_Discuss4 = TxtDiscuss4.Text
 
 
+        Dim oWord As Word.Application = Nothing
+        Dim oDoc As Word.Document = Nothing
+        Dim filename As String = ""
         Try
-            Dim oWord As Word.Application = CType(CreateObject("Word.Application"), Word.Application)
-            Dim filename As String = Drugmisuse.extractresource("recovery_plan.doc", My.Resources.lo_recovery_plan_template)
-            Dim oDoc As Word.Document = oWord.Documents.Open(filename)
+            oWord = CType(CreateObject("Word.Application"), Word.Application)
+            filename = Drugmisuse.extractresource("recovery_plan.doc", My.Resources.lo_recovery_plan_template)
+            oDoc = oWord.Documents.Open(filename)
 
             oWord.Visible = False                           'ensure it is hidden from the user
 
@@ -418,11 +429,21 @@ Public Class FrmPlan
                 oDoc.PrintOut()
             End If
 
+            MsgBox("The file has been sent to the printer.")
+        Catch ex As Exception
+            MsgBox(ex.ToString)
+        Finally
             'close the document and tidy up
-            oDoc.Close(False)
+            Try
+                If oDoc IsNot Nothing Then oDoc.Close(False)
+            Catch
+            End Try
             ' Close(False) above discards the typed text, so the extracted file is deleted
             ' unchanged. Only the printed copy holds the plan.
-            oWord.Application.Quit()
+            Try
+                If oWord IsNot Nothing Then oWord.Application.Quit()
+            Catch
+            End Try
             ' A failure to delete the extracted file is ignored, so it is not reported as a print
             ' error.
             Try
@@ -431,11 +452,7 @@ Public Class FrmPlan
                 End If
             Catch
             End Try
-        Catch ex As Exception
-            MsgBox(ex.ToString)
         End Try
-
-        MsgBox("The file has been sent to the printer.")
         
         BtnSave.Enabled = True
         BtnClose.Enabled = True
