@@ -243,6 +243,8 @@ Partial Public Class Drugmisuse
 
         Catch ex As Exception
             'unable to open
+        Finally
+            myprocess.Dispose()
         End Try
     End Sub
 
@@ -261,6 +263,8 @@ Partial Public Class Drugmisuse
 
         Catch ex As Exception
             'unable to open
+        Finally
+            myprocess.Dispose()
         End Try
     End Sub
 
@@ -336,6 +340,8 @@ Partial Public Class Drugmisuse
             SetForegroundWindow(myprocess.MainWindowHandle)
         Catch ex As Exception
             'unable to open
+        Finally
+            myprocess.Dispose()
         End Try
     End Sub
 
@@ -362,6 +368,8 @@ Partial Public Class Drugmisuse
             SetForegroundWindow(myprocess.MainWindowHandle)
         Catch ex As Exception
             'unable to open
+        Finally
+            myprocess.Dispose()
         End Try
     End Sub
 
@@ -410,6 +418,8 @@ Partial Public Class Drugmisuse
             SetForegroundWindow(myprocess.MainWindowHandle)
         Catch ex As Exception
             'unable to open
+        Finally
+            myprocess.Dispose()
         End Try
     End Sub
 
@@ -427,6 +437,8 @@ Partial Public Class Drugmisuse
             SetForegroundWindow(myprocess.MainWindowHandle)
         Catch ex As Exception
             'unable to open
+        Finally
+            myprocess.Dispose()
         End Try
     End Sub
 
@@ -444,6 +456,8 @@ Partial Public Class Drugmisuse
             SetForegroundWindow(myprocess.MainWindowHandle)
         Catch ex As Exception
             'unable to open
+        Finally
+            myprocess.Dispose()
         End Try
     End Sub
 
@@ -461,6 +475,8 @@ Partial Public Class Drugmisuse
             SetForegroundWindow(myprocess.MainWindowHandle)
         Catch ex As Exception
             'unable to open
+        Finally
+            myprocess.Dispose()
         End Try
     End Sub
 
@@ -478,6 +494,8 @@ Partial Public Class Drugmisuse
             SetForegroundWindow(myprocess.MainWindowHandle)
         Catch ex As Exception
             'unable to open
+        Finally
+            myprocess.Dispose()
         End Try
     End Sub
 
@@ -495,6 +513,8 @@ Partial Public Class Drugmisuse
             SetForegroundWindow(myprocess.MainWindowHandle)
         Catch ex As Exception
             'unable to open
+        Finally
+            myprocess.Dispose()
         End Try
     End Sub
 
@@ -512,6 +532,8 @@ Partial Public Class Drugmisuse
             SetForegroundWindow(myprocess.MainWindowHandle)
         Catch ex As Exception
             'unable to open
+        Finally
+            myprocess.Dispose()
         End Try
     End Sub
 
@@ -528,6 +550,8 @@ Partial Public Class Drugmisuse
             SetForegroundWindow(myprocess.MainWindowHandle)
         Catch ex As Exception
             'unable to open
+        Finally
+            myprocess.Dispose()
         End Try
     End Sub
 
@@ -547,6 +571,8 @@ Partial Public Class Drugmisuse
             SetForegroundWindow(myprocess.MainWindowHandle)
         Catch ex As Exception
             'unable to open
+        Finally
+            myprocess.Dispose()
         End Try
     End Sub
 
@@ -563,6 +589,8 @@ Partial Public Class Drugmisuse
             SetForegroundWindow(myprocess.MainWindowHandle)
         Catch ex As Exception
             'unable to open
+        Finally
+            myprocess.Dispose()
         End Try
     End Sub
 
@@ -579,6 +607,8 @@ Partial Public Class Drugmisuse
             SetForegroundWindow(myprocess.MainWindowHandle)
         Catch ex As Exception
             'unable to open
+        Finally
+            myprocess.Dispose()
         End Try
     End Sub
 
@@ -595,6 +625,8 @@ Partial Public Class Drugmisuse
             SetForegroundWindow(myprocess.MainWindowHandle)
         Catch ex As Exception
             'unable to open
+        Finally
+            myprocess.Dispose()
         End Try
     End Sub
 
@@ -611,6 +643,8 @@ Partial Public Class Drugmisuse
             SetForegroundWindow(myprocess.MainWindowHandle)
         Catch ex As Exception
             'unable to open
+        Finally
+            myprocess.Dispose()
         End Try
     End Sub
 
@@ -627,6 +661,8 @@ Partial Public Class Drugmisuse
             SetForegroundWindow(myprocess.MainWindowHandle)
         Catch ex As Exception
             'unable to open
+        Finally
+            myprocess.Dispose()
         End Try
     End Sub
 
@@ -643,6 +679,8 @@ Partial Public Class Drugmisuse
             SetForegroundWindow(myprocess.MainWindowHandle)
         Catch ex As Exception
             'unable to open
+        Finally
+            myprocess.Dispose()
         End Try
     End Sub
 
@@ -659,6 +697,8 @@ Partial Public Class Drugmisuse
             SetForegroundWindow(myprocess.MainWindowHandle)
         Catch ex As Exception
             'unable to open
+        Finally
+            myprocess.Dispose()
         End Try
     End Sub
 
@@ -675,6 +715,8 @@ Partial Public Class Drugmisuse
             SetForegroundWindow(myprocess.MainWindowHandle)
         Catch ex As Exception
             'unable to open
+        Finally
+            myprocess.Dispose()
         End Try
     End Sub
 
@@ -691,6 +733,8 @@ Partial Public Class Drugmisuse
             SetForegroundWindow(myprocess.MainWindowHandle)
         Catch ex As Exception
             'unable to open
+        Finally
+            myprocess.Dispose()
         End Try
     End Sub
 
@@ -727,6 +771,8 @@ Partial Public Class Drugmisuse
             SetForegroundWindow(myprocess.MainWindowHandle)
         Catch ex As Exception
             'unable to open
+        Finally
+            myprocess.Dispose()
         End Try
     End Sub
 

@@ -45,6 +45,8 @@ Partial Public Class Drugmisuse
             SetForegroundWindow(oProc.MainWindowHandle)
         Catch ex As Exception
 
+        Finally
+            oProc.Dispose()
         End Try
     End Sub
     Private Sub LinkBBVPrevention_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkBBVPrevention.LinkClicked
@@ -59,6 +61,8 @@ Partial Public Class Drugmisuse
             SetForegroundWindow(oProc.MainWindowHandle)
         Catch ex As Exception
 
+        Finally
+            oProc.Dispose()
         End Try
     End Sub
     Private Sub LinkLabel3_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel3.LinkClicked
@@ -73,6 +77,8 @@ Partial Public Class Drugmisuse
             SetForegroundWindow(oProc.MainWindowHandle)
         Catch ex As Exception
 
+        Finally
+            oProc.Dispose()
         End Try
     End Sub
 #End Region
