@@ -311,6 +311,7 @@ Public Class RCvalue
 
         ' The results are read back from the RC globals however the dialog was closed.
         myFORM.ShowDialog()
+        myFORM.Dispose()
         StrExtension = RCExtension
         dStartdate = RCStartDate
         intPriority = RCPriority
