@@ -82,7 +82,9 @@ Public Class FrmBlank
                 CBoxClinician.Items.Add(Name)
             Next
             ' gSetClinician remembers the last clinician chosen by this user.
-            CBoxClinician.Text = CStr(Microsoft.Win32.Registry.CurrentUser.CreateSubKey("talrivik").GetValue(gUser.UserID, ""))
+            Using Key As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("talrivik")
+                CBoxClinician.Text = CStr(Key.GetValue(gUser.UserID, ""))
+            End Using
             CBoxConsult.Items.AddRange([Enum].GetNames(GetType(NewGpass.EnumEncounterType)))
             p = getPatient()
         Else
@@ -409,6 +411,7 @@ Public Class FrmBlank
         Dim Key As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.ClassesRoot.OpenSubKey("http\shell\open\command", False)
         If Key Is Nothing Then Return ""
         Dim Command As String = CStr(Key.GetValue("", "")).Trim
+        Key.Close()
         If Command.StartsWith("""") Then Return Command.Substring(1, Command.IndexOf("""", 1) - 1)
         Return Command.Split(" "c)(0)
     End Function
