@@ -257,4 +257,32 @@ Public Class DrugMisuseTests
         Assert.Contains("{\*\bkmkstart Score}3{\*\bkmkend Score}", Document)
     End Sub
 
+    <Fact>
+    Public Sub ClearingAnAntigenResultStepsBackOnlyWhatItChanged()
+        ' With the chronic check already reviewed, a positive result changes neither the review nor the PCR.
+        Open(Sub() Entry(#10/5/2026#, "9kR..", "Chronic hep annual review", "Declined"))
+        Click(Template.RCvalue21, True)
+        Assert.Equal("Pass", Mark(Template.RCPCR))
+        Click(Template.RCAntigPos, True)
+        Click(Template.RCAntigPos, False)
+        Assert.Equal("Pass", Mark(Template.RCPCR))
+    End Sub
+
+    <Fact>
+    Public Sub RecoveryPlanPrintsWhatItsBoxesHold()
+        Open()
+        Dim Plan As New FrmPlan
+        Plan.Show()
+        Dim Printed As String = Path.GetTempFileName
+        Environment.SetEnvironmentVariable("WORD_PRINT_OUT", Printed)
+        Plan.TxtAim1.Text = "Reduce methadone"
+        Answering(Sub() Plan.BtnSave.PerformClick())
+        Assert.Contains("Reduce methadone", File.ReadAllText(Printed))
+        ' A box cleared before printing again is not printed from the earlier text.
+        Plan.TxtAim1.Text = ""
+        Answering(Sub() Plan.BtnSave.PerformClick())
+        Assert.DoesNotContain("Reduce methadone", File.ReadAllText(Printed))
+        Plan.Close()
+    End Sub
+
 End Class

@@ -31,6 +31,8 @@ Public Class GpassTests
         Assert.Equal("Screening - Systolic", Code("2469.")(1)("ReadCodeDescription"))
         Assert.Equal(1, Main.PrescribingHistory.Select("BNFChapter = '0208020'").Length)
         Assert.Equal(1, Main.PrescribingHistory.Select("BNFChapter = '0205051'").Length)
+        ' A name shorter than the first prefix tested ("Warfarin") still finds its chapter.
+        Assert.Equal(1, Main.PrescribingHistory.Select("BNFChapter = '1001030'").Length)
     End Sub
 
     <Fact>
