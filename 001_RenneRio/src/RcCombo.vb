@@ -79,7 +79,7 @@ Partial Public Class RcCombo
 		End If
 
 
-        If ClinicalSystem = SystemType.VisionLinux Then
+        If ClinicalSystem = FrmBlank.Systems.VISION Then
             F.LblDate.Text = "Event Date"
 
             F.CmboVPriority.Visible = True
@@ -113,7 +113,7 @@ Partial Public Class RcCombo
             End If
 
         End If
-		If ClinicalSystem = SystemType.Vision Then
+		If ClinicalSystem = FrmBlank.Systems.GPASS Then
 			F.CmboVPriority.Visible = False
 			F.CmboGPPriority.Visible = True
 			F.CmboGPPriority.BringToFront()
@@ -298,7 +298,7 @@ Partial Public Class RcCombo
     End Property
     ''' <summary>
     ''' This raises no event. It controls the episode type in the popup only when ClinicalSystem is
-    ''' SystemType.VisionLinux.
+    ''' FrmBlank.Systems.VISION.
     ''' </summary>
     Public Property EpisodeTypeFlag() As Boolean
         Get
@@ -446,8 +446,8 @@ Partial Public Class RcCombo
         RCtermIDE = Cbo.TermIDE
         ' Priority is written to the field so PriorityChange fires once, from the block below.
         ' Other systems keep the previous priority.
-        If ClinicalSystem = SystemType.Vision Then intPriority = CShort(2) '2
-        If ClinicalSystem = SystemType.VisionLinux Then intPriority = CShort(3) '3
+        If ClinicalSystem = FrmBlank.Systems.GPASS Then intPriority = CShort(2) '2
+        If ClinicalSystem = FrmBlank.Systems.VISION Then intPriority = CShort(3) '3
         Extension = Cbo.Extension
         HiddenExtension = Cbo.HiddenExtension
         EpisodeType = Cbo.EpisodeType
