@@ -20,7 +20,7 @@ Friend Class FrmComboPopUp
         CmboExtension = Me.Text1.Text
         CmboNumValue = Me.TxtValue.Text
 
-        If Main.ClinicalSystem = 1 Then
+        If Main.ClinicalSystem = FrmBlank.Systems.GPASS Then
             ' Low, Medium and High map to 2, 1 and 0, so High is the smallest number. With nothing
             ' selected the priority keeps its previous value.
             If CmboGPPriority.SelectedIndex = 0 Then CmboPriority = 2
@@ -28,7 +28,7 @@ Friend Class FrmComboPopUp
             If CmboGPPriority.SelectedIndex = 2 Then CmboPriority = 0
         End If
 
-        If Main.ClinicalSystem = 2 Then
+        If Main.ClinicalSystem = FrmBlank.Systems.VISION Then
             ' The list holds the digits 0 to 9, so the priority is the digit itself.
             CmboPriority = CShort(CmboVPriority.Text)
             ' The episode type is only written when CmboTypeFlag is set; otherwise the previous
@@ -58,7 +58,7 @@ Friend Class FrmComboPopUp
         'how many char are already in the text passed into the form) so that max char entry in this box is
         'either the full limit or the limit less the original text.
 
-        If Main.ClinicalSystem = 1 Then
+        If Main.ClinicalSystem = FrmBlank.Systems.GPASS Then
             ' The limit leaves room for text already passed in: with CmboExtInt at 40 the box
             ' takes 210 more characters and the bar is full at 210.
             Me.Text1.MaxLength = 250 - CmboExtInt
@@ -67,7 +67,7 @@ Friend Class FrmComboPopUp
                 Me.PB1.Value = Me.Text1.Text.Length
             End If
         End If
-        If Main.ClinicalSystem = 2 Then
+        If Main.ClinicalSystem = FrmBlank.Systems.VISION Then
             Me.Text1.MaxLength = 1000 - CmboExtInt
             Me.PB1.Maximum = 1000 - CmboExtInt
             If Me.Text1.TextLength < 1000 Then
@@ -94,12 +94,12 @@ Friend Class FrmComboPopUp
         CCmboPriority = CmboPriority
         CCmboEpisodeType = CmboEpisodeType
 
-        If Main.ClinicalSystem = 1 Then
+        If Main.ClinicalSystem = FrmBlank.Systems.GPASS Then
             If CmboGPPriority.SelectedIndex = 0 Then CCmboPriority = 2
             If CmboGPPriority.SelectedIndex = 1 Then CCmboPriority = 1
             If CmboGPPriority.SelectedIndex = 2 Then CCmboPriority = 0
         End If
-        If Main.ClinicalSystem = 2 Then
+        If Main.ClinicalSystem = FrmBlank.Systems.VISION Then
             CCmboPriority = CShort(CmboVPriority.Text)
             CCmboEpisodeType = CmboEpisodeType
         End If

@@ -55,7 +55,7 @@ Public Module Main
                     As String, ByVal lpReturnedString As String, ByVal nsize As Integer, ByVal lpfilename As String) As Integer
 
     Public Function GetClinicalSystem() As Short
-        ClinicalSystem = 2
+        ClinicalSystem = FrmBlank.Systems.VISION
         ConmgrCount = GetProcessCountForCurrentUser("conmgr.exe")
         Return ClinicalSystem
     End Function

@@ -136,7 +136,7 @@ Public Class RCvalue
 
         ' ClinicalSystem 2 uses CmboVPriority, the episode type and the qualifier lists.
         ' ClinicalSystem 1 uses only CmboGPPriority. Any other value sets neither.
-        If ClinicalSystem = 2 Then
+        If ClinicalSystem = FrmBlank.Systems.VISION Then
             myFORM.LblDate.Text = "Event Date"
             myFORM.CmboVPriority.Visible = True
             myFORM.CmboGPPriority.Visible = False
@@ -253,7 +253,7 @@ Public Class RCvalue
                 End If
             End If
         End If
-        If ClinicalSystem = 1 Then
+        If ClinicalSystem = FrmBlank.Systems.GPASS Then
             myFORM.CmboVPriority.Visible = False
             myFORM.CmboGPPriority.Visible = True
             myFORM.CmboGPPriority.BringToFront()
@@ -627,8 +627,8 @@ Public Class RCvalue
             Extension = ""
             ' The priority resets to 2 under system 1 and to 3 under system 2. Under any other
             ' system it is kept.
-            If ClinicalSystem = 1 Then intPriority = "2"
-            If ClinicalSystem = 2 Then intPriority = "3"
+            If ClinicalSystem = FrmBlank.Systems.GPASS Then intPriority = "2"
+            If ClinicalSystem = FrmBlank.Systems.VISION Then intPriority = "3"
         End If
         RaiseEvent ValueChange()
     End Sub

@@ -30,7 +30,7 @@ Friend Class FrmPopUp
 
         ' Priority runs in reverse here: Low (index 0) gives 2, Medium gives 1, High gives 0. With
         ' no selection (index -1), RCPriority keeps its earlier value.
-        If ClinicalSystem = 1 Then
+        If ClinicalSystem = FrmBlank.Systems.GPASS Then
             If CmboGPPriority.SelectedIndex = 0 Then
                 RCPriority = 2
             End If
@@ -45,7 +45,7 @@ Friend Class FrmPopUp
 
         End If
 
-        If ClinicalSystem = 2 Then
+        If ClinicalSystem = FrmBlank.Systems.VISION Then
             ' The value is the digit text shown in the list, "0" to "9".
             RCPriority = CmboVPriority.Text
             If RCTypeFlag = True Then
@@ -143,7 +143,7 @@ Friend Class FrmPopUp
     '------------------------
     Private Sub Text1_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Text1.TextChanged
         Dim CHK1 As Integer
-        If ClinicalSystem = 1 Then
+        If ClinicalSystem = FrmBlank.Systems.GPASS Then
             ' The limit is shared with the existing text: with RCExtInt = 40, at most 210 more
             ' characters fit, and the bar fills at 210.
             Text1.MaxLength = 250 - RCExtInt
@@ -154,7 +154,7 @@ Friend Class FrmPopUp
             End If
 
         End If
-        If ClinicalSystem = 2 Then
+        If ClinicalSystem = FrmBlank.Systems.VISION Then
             Text1.MaxLength = 1000 - RCExtInt
             PB1.Maximum = 1000 - RCExtInt
             If Text1.TextLength < 1000 Then
@@ -183,7 +183,7 @@ Friend Class FrmPopUp
         CRCQualValue = RCQualValue
         CRCEpisodeType = RCEpisodeType
 
-        If ClinicalSystem = 1 Then
+        If ClinicalSystem = FrmBlank.Systems.GPASS Then
             If CmboGPPriority.SelectedIndex = 0 Then
                 CRCPriority = 2
             End If
@@ -198,7 +198,7 @@ Friend Class FrmPopUp
 
         End If
 
-        If ClinicalSystem = 2 Then
+        If ClinicalSystem = FrmBlank.Systems.VISION Then
             CRCPriority = CmboVPriority.Text
             ' Qualifier and episode type are copied from the globals, not from the combo boxes.
             CRCQualValue = RCQualValue

@@ -170,11 +170,11 @@ Partial Public Class Diabetes
 
         ' Only the values 1 and 2 set the version text. Any other ClinicalSystem value leaves
         ' LblVersion as it was.
-        If Main.ClinicalSystem = 1 Then         ' GPASS filing system in use.
+        If Main.ClinicalSystem = Systems.GPASS Then         ' GPASS filing system in use.
             LblVersion.Text = "Version " + RenneRio.FrmBlank.HiGVersion
         End If
 
-        If Main.ClinicalSystem = 2 Then
+        If Main.ClinicalSystem = Systems.VISION Then
             LblVersion.Text = "Version " + RenneRio.FrmBlank.HiVVersion
         End If
 

@@ -565,7 +565,7 @@ Partial Public Class Diabetes
         ' can all fire for the same close, and a second pass would prepend the text to Extension
         ' again.
         If saved = False Then
-            If RenneRio.Main.ClinicalSystem = 2 Then
+            If RenneRio.Main.ClinicalSystem = Systems.VISION Then
                 If RCSystolic.vTextBox.Text <> "" And RCDiastolic.vTextBox.Text <> "" Then
                     RCSystolic.ReadCode = "246.."
                     ' Systolic and diastolic go out as one coded entry. For example, 132 and 84
@@ -597,7 +597,7 @@ Partial Public Class Diabetes
         ' The same merge as ToolStripButton6_Click. Any change must be made in all three copies.
         exiting = True
         If saved = False Then
-            If RenneRio.Main.ClinicalSystem = 2 Then
+            If RenneRio.Main.ClinicalSystem = Systems.VISION Then
                 If RCSystolic.vTextBox.Text <> "" And RCDiastolic.vTextBox.Text <> "" Then
                     RCSystolic.ReadCode = "246.."
                     RCSystolic.Extension = RCSystolic.vTextBox.Text & ":" & RCDiastolic.vTextBox.Text & ": " & RCSystolic.Extension
@@ -622,7 +622,7 @@ Partial Public Class Diabetes
         ' twice.
         exiting = True
         If saved = False Then
-            If RenneRio.Main.ClinicalSystem = 2 Then
+            If RenneRio.Main.ClinicalSystem = Systems.VISION Then
                 If RCSystolic.vTextBox.Text <> "" And RCDiastolic.vTextBox.Text <> "" Then
                     RCSystolic.ReadCode = "246.."
                     RCSystolic.Extension = RCSystolic.vTextBox.Text & ":" & RCDiastolic.vTextBox.Text & ": " & RCSystolic.Extension

@@ -533,13 +533,13 @@ Partial Public Class Drugmisuse
 
                     ' ClinicalSystem 1 fills the combo box and 2 fills the text box. Any other
                     ' value fills neither.
-                    If ClinicalSystem = 1 Then
+                    If ClinicalSystem = Systems.GPASS Then
                         CmboContract1.Text = contract1
                         CmboContract1.BackColor = Color.LightYellow
                     End If
 
 
-                    If ClinicalSystem = 2 Then
+                    If ClinicalSystem = Systems.VISION Then
                         TxtContract1.Text = contract1
                         TxtContract1.BackColor = Color.LightYellow
                     End If
@@ -551,12 +551,12 @@ Partial Public Class Drugmisuse
                     contract2 = splitcontract(1).Remove(0, 1)
                     contract2 = contract2.Trim
 
-                    If ClinicalSystem = 1 Then
+                    If ClinicalSystem = Systems.GPASS Then
                         CmboContract2.Text = contract2
                         CmboContract2.BackColor = Color.LightYellow
                     End If
 
-                    If ClinicalSystem = 2 Then
+                    If ClinicalSystem = Systems.VISION Then
                         TxtContract2.Text = contract2
                         TxtContract2.BackColor = Color.LightYellow
                     End If

@@ -339,7 +339,7 @@ Partial Public Class Drugmisuse
                     ' The popup flag is written only when ClinicalSystem is 1. The buttons swap
                     ' only when SetPatientFlag returns True. A False return leaves them as they
                     ' were with no message, and an exception shows a message instead.
-                    If ClinicalSystem = 1 Then
+                    If ClinicalSystem = Systems.GPASS Then
                         Try
                             If SetPatientFlag(p, "DrugMisFlag", "1") Then
                                 BtnEnable.Visible = False
@@ -413,7 +413,7 @@ Partial Public Class Drugmisuse
 
                     ' Like the Fail sweep, unticking clears the popup flag only while
                     ' GridArray3(1, 1) is empty.
-                    If ClinicalSystem = 1 Then
+                    If ClinicalSystem = Systems.GPASS Then
                         Try
                             If SetPatientFlag(p, "DrugMisFlag", "0") Then
                                 BtnEnable.Visible = True
@@ -437,7 +437,7 @@ Partial Public Class Drugmisuse
             If RCOffES.Value = 1 Then
                 GetStatus(RCOffES, LblDefault)
                 ChangeStatus("Pass", RCOffES, LblDefault)
-                If ClinicalSystem = 1 Then
+                If ClinicalSystem = Systems.GPASS Then
                     Try
                         If SetPatientFlag(p, "DrugMisFlag", "0") Then
                             BtnEnable.Visible = True
@@ -451,7 +451,7 @@ Partial Public Class Drugmisuse
             If RCOffES.Value = 0 Then
                 ChangeStatus("Back", RCOffES, LblDefault)
                 If CurrentlyOn Then
-                    If ClinicalSystem = 1 Then
+                    If ClinicalSystem = Systems.GPASS Then
                         Try
                             If SetPatientFlag(p, "DrugMisFlag", "1") Then
                                 BtnEnable.Visible = False

@@ -229,7 +229,7 @@ Partial Public Class Drugmisuse
             If Combocheck.Text <> "" Then Combovalue = True
         Next
 
-        If RenneRio.Main.ClinicalSystem = 1 Then
+        If RenneRio.Main.ClinicalSystem = Systems.GPASS Then
             If ClinicalNotes.Text <> "" Then ClinicalN = True
         End If
         ' The prompt is offered when anything was recorded: any coded value of 1, any combo text,
@@ -329,7 +329,7 @@ Partial Public Class Drugmisuse
             End If
 
 20:         If RCContract.Value = 1 Then
-                If RenneRio.Main.ClinicalSystem = 1 Then
+                If RenneRio.Main.ClinicalSystem = Systems.GPASS Then
                     If Me.CmboContract1.Text <> "" And Me.CmboContract2.Text <> "" Then
                         RCContract.Extension = ("Contract agreed with " & CmboContract1.Text & " & " & CmboContract2.Text)
                     End If
@@ -338,7 +338,7 @@ Partial Public Class Drugmisuse
                     End If
                 End If
 
-                If RenneRio.Main.ClinicalSystem = 2 Then
+                If RenneRio.Main.ClinicalSystem = Systems.VISION Then
                     If Me.TxtContract1.Text <> "" And Me.TxtContract2.Text <> "" Then
                         RCContract.Extension = ("Contract agreed with " & TxtContract1.Text & " & " & TxtContract2.Text)
                     End If
@@ -378,7 +378,7 @@ Partial Public Class Drugmisuse
             If Combocheck.Text <> "" Then Combovalue = True
         Next
 
-        If RenneRio.Main.ClinicalSystem = 1 Then
+        If RenneRio.Main.ClinicalSystem = Systems.GPASS Then
             If ClinicalNotes.Text <> "" Then ClinicalN = True
         End If
         If (Value = True Or Combovalue = True Or ClinicalN = True) And RConsult = False Then
@@ -465,7 +465,7 @@ Partial Public Class Drugmisuse
             End If
 
 20:         If RCContract.Value = 1 Then
-                If RenneRio.Main.ClinicalSystem = 1 Then
+                If RenneRio.Main.ClinicalSystem = Systems.GPASS Then
                     If Me.CmboContract1.Text <> "" And Me.CmboContract2.Text <> "" Then
                         RCContract.Extension = ("Contract agreed with " & CmboContract1.Text & " & " & CmboContract2.Text)
                     End If
@@ -474,7 +474,7 @@ Partial Public Class Drugmisuse
                     End If
                 End If
 
-                If RenneRio.Main.ClinicalSystem = 2 Then
+                If RenneRio.Main.ClinicalSystem = Systems.VISION Then
                     If Me.TxtContract1.Text <> "" And Me.TxtContract2.Text <> "" Then
                         RCContract.Extension = ("Contract agreed with " & TxtContract1.Text & " & " & TxtContract2.Text)
                     End If

@@ -23,7 +23,7 @@ Public Class FrmChristo
         TempPatient = FrmBlank.p
         ' When ClinicalSystem is 2, Main.ClinicianName must hold a NewGpass.Clinician. TryCast
         ' gives Nothing for anything else, and Name cannot then be read.
-        If Main.ClinicalSystem = 2 Then
+        If Main.ClinicalSystem = FrmBlank.Systems.VISION Then
             Dim TempAssessor As NewGpass.Clinician
             TempAssessor = TryCast(Main.ClinicianName, NewGpass.Clinician)
             TxtAssessor.Text = TempAssessor.Name

@@ -49,7 +49,7 @@ Public Class FrmPlan
         ' Otherwise it comes from the clinician selected on Drugmisuse. The plan date starts as
         ' the consultation date.
         Dim p As NewGpass.Patient = RenneRio.FrmBlank.p
-        If RenneRio.Main.ClinicalSystem = 2 Then
+        If RenneRio.Main.ClinicalSystem = RenneRio.FrmBlank.Systems.VISION Then
             Dim c As NewGpass.Clinician = TryCast(RenneRio.Main.ClinicianName, NewGpass.Clinician)
             TxtAssessor.Text = c.Name
         Else

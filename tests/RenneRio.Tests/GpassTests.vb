@@ -14,7 +14,7 @@ Public Class GpassTests
         Answering(Sub() Blank = New FrmBlank)
         Environment.SetEnvironmentVariable("GPASS_DATA", Path.Combine(Repo, "stubs", "gpass-data.xml"))
         Environment.SetEnvironmentVariable("GPASS_PATIENT_ID", "1001")
-        Main.ClinicalSystem = 1
+        Main.ClinicalSystem = FrmBlank.Systems.GPASS
         gpasscode.gGetclinicians()
         FrmBlank.p = gpasscode.getPatient()
     End Sub
