@@ -153,11 +153,11 @@ Public Module gpasscode
         Dim gpevent As NewGpass.GPASSValuesEvent
         Dim hevent As NewGpass.ReadCodeEvent
         Dim sevent As NewGpass.ScreeningEvent
-        Dim sstart As String
+        Dim spriority As String
         Dim slabel As String
         Dim svalue As String
         Dim scode As String
-        Dim sexclude As Boolean
+        Dim sinclude As Boolean
         Dim inr1 As Date = #1/1/1800#
         Dim inr2 As Date = #1/1/1800#
         Dim inr1t As String = ""
@@ -209,54 +209,54 @@ Public Module gpasscode
                     If TypeOf e Is NewGpass.GPASSValuesEvent And CareValues Then
                         Try
                             gpevent = e
-                            sexclude = False
+                            sinclude = False
                             scode = ""
-                            sstart = ""
+                            spriority = ""
                             ' Only the labels tested below produce a row. Any other label leaves
                             ' scode empty and is skipped.
                             If gpevent.ValueLabel = "Weight" Then
                                 scode = "22A.."
-                                sexclude = True
+                                sinclude = True
                             End If
                             If gpevent.ValueLabel = "Height" Then
                                 scode = "229.."
-                                sexclude = True
+                                sinclude = True
                             End If
                             If gpevent.ValueLabel = "Systolic" Then
                                 scode = "2469."
-                                sexclude = True
+                                sinclude = True
                             End If
                             If gpevent.ValueLabel = "Diastolic" Then
                                 scode = "246A."
-                                sexclude = True
+                                sinclude = True
                             End If
                             If gpevent.ValueLabel = "HbA1c" Then
                                 scode = "44TB."
-                                sexclude = True
+                                sinclude = True
                             End If
                             If gpevent.ValueLabel = "eGFR" Then
                                 scode = "451F."
-                                sexclude = True
+                                sinclude = True
                             End If
                             If gpevent.ValueLabel = "Creat" Then
                                 scode = "44J3."
-                                sexclude = True
+                                sinclude = True
                             End If
                             If gpevent.ValueLabel = "Tot Chol" Then
                                 scode = "44PH."
-                                sexclude = True
+                                sinclude = True
                             End If
                             If gpevent.ValueLabel = "HDL" Then
                                 scode = "44P5."
-                                sexclude = True
+                                sinclude = True
                             End If
                             If gpevent.ValueLabel = "Card given" Then
                                 scode = "936.."
-                                sexclude = True
+                                sinclude = True
                             End If
                             If gpevent.ValueLabel = "INR" Then
                                 scode = "11111"
-                                sexclude = True
+                                sinclude = True
                             End If
                             ' Low and High INR values recorded on the same date merge into one
                             ' "Target INR range" row, for example "2.0" and "3.0" give "2.0 to
@@ -272,7 +272,7 @@ Public Module gpasscode
                                 If inr2t <> "" Then
                                     If DateTime.Compare(inr1, inr2) = 0 Then
                                         scode = "66Q7."
-                                        sexclude = True
+                                        sinclude = True
                                         inrr = inr1t & " to " & inr2t
                                         ' The event object itself is relabelled so that the shared
                                         ' row-adding code below shows the merged range.
@@ -294,7 +294,7 @@ Public Module gpasscode
                                 If inr1t <> "" Then
                                     If DateTime.Compare(inr1, inr2) = 0 Then
                                         scode = "66Q7."
-                                        sexclude = True
+                                        sinclude = True
                                         inrr = inr1t & " to " & inr2t
                                         gpevent.Value = inrr
                                         gpevent.ValueLabel = "Target INR range"
@@ -306,14 +306,14 @@ Public Module gpasscode
                                 End If
                             End If
 
-                            If sexclude = False Then
+                            If sinclude = False Then
                                 scode = ""
                             End If
                             ' Value rows always pass "2" in this position, where Read code rows
                             ' pass the event priority.
-                            sstart = "2"
+                            spriority = "2"
                             If scode <> "" Then
-                                FrmBlank.MainInstance.AddHistoryRow(gpevent.Date, gpevent.Date, gpevent.ValueLabel, gpevent.Value, scode, sstart)
+                                FrmBlank.MainInstance.AddHistoryRow(gpevent.Date, gpevent.Date, gpevent.ValueLabel, gpevent.Value, scode, spriority)
                             End If
                         Catch
 
@@ -325,32 +325,32 @@ Public Module gpasscode
 
                             slabel = ""
                             svalue = ""
-                            sstart = ""
+                            spriority = ""
                             ' Each screening measurement becomes its own row, dated to the day. A
                             ' zero or negative reading adds no row.
                             If CLng(sevent.Weight) And sevent.Weight > 0 Then
                                 slabel = "Screening - Weight"
                                 svalue = "22A.."
-                                sstart = "2"
-                                FrmBlank.MainInstance.AddHistoryRow(sevent.Date.Date, sevent.Date.Date, slabel, sevent.Weight, svalue, sstart)
+                                spriority = "2"
+                                FrmBlank.MainInstance.AddHistoryRow(sevent.Date.Date, sevent.Date.Date, slabel, sevent.Weight, svalue, spriority)
                             End If
                             If CLng(sevent.Height) And sevent.Height > 0 Then
                                 slabel = "Screening - Height"
                                 svalue = "229.."
-                                sstart = "2"
-                                FrmBlank.MainInstance.AddHistoryRow(sevent.Date.Date, sevent.Date.Date, slabel, sevent.Height, svalue, sstart)
+                                spriority = "2"
+                                FrmBlank.MainInstance.AddHistoryRow(sevent.Date.Date, sevent.Date.Date, slabel, sevent.Height, svalue, spriority)
                             End If
                             If sevent.Systolic And sevent.Systolic > 0 Then
                                 slabel = "Screening - Systolic"
                                 svalue = "2469."
-                                sstart = "2"
-                                FrmBlank.MainInstance.AddHistoryRow(sevent.Date.Date, sevent.Date.Date, slabel, sevent.Systolic, svalue, sstart)
+                                spriority = "2"
+                                FrmBlank.MainInstance.AddHistoryRow(sevent.Date.Date, sevent.Date.Date, slabel, sevent.Systolic, svalue, spriority)
                             End If
                             If sevent.Diastolic And sevent.Diastolic > 0 Then
                                 slabel = "Screening - Diastolic"
                                 svalue = "246A."
-                                sstart = "2"
-                                FrmBlank.MainInstance.AddHistoryRow(sevent.Date.Date, sevent.Date.Date, slabel, sevent.Diastolic, svalue, sstart)
+                                spriority = "2"
+                                FrmBlank.MainInstance.AddHistoryRow(sevent.Date.Date, sevent.Date.Date, slabel, sevent.Diastolic, svalue, spriority)
                             End If
                         Catch
 
@@ -375,52 +375,52 @@ Public Module gpasscode
                     If TypeOf e Is NewGpass.GPASSValuesEvent And CareValues Then
                         Try
                             gpevent = e
-                            sexclude = False
+                            sinclude = False
                             scode = ""
-                            sstart = ""
+                            spriority = ""
                             If gpevent.ValueLabel = "Weight" Then
                                 scode = "22A.."
-                                sexclude = True
+                                sinclude = True
                             End If
                             If gpevent.ValueLabel = "Height" Then
                                 scode = "229.."
-                                sexclude = True
+                                sinclude = True
                             End If
                             If gpevent.ValueLabel = "Systolic" Then
                                 scode = "2469."
-                                sexclude = True
+                                sinclude = True
                             End If
                             If gpevent.ValueLabel = "Diastolic" Then
                                 scode = "246A."
-                                sexclude = True
+                                sinclude = True
                             End If
                             If gpevent.ValueLabel = "HbA1c" Then
                                 scode = "44TB."
-                                sexclude = True
+                                sinclude = True
                             End If
                             If gpevent.ValueLabel = "eGFR" Then
                                 scode = "451F."
-                                sexclude = True
+                                sinclude = True
                             End If
                             If gpevent.ValueLabel = "Creat" Then
                                 scode = "44J3."
-                                sexclude = True
+                                sinclude = True
                             End If
                             If gpevent.ValueLabel = "Tot Chol" Then
                                 scode = "44PH."
-                                sexclude = True
+                                sinclude = True
                             End If
                             If gpevent.ValueLabel = "HDL" Then
                                 scode = "44P5."
-                                sexclude = True
+                                sinclude = True
                             End If
                             If gpevent.ValueLabel = "Card given" Then
                                 scode = "936.."
-                                sexclude = True
+                                sinclude = True
                             End If
                             If gpevent.ValueLabel = "INR" Then
                                 scode = "11111"
-                                sexclude = True
+                                sinclude = True
                             End If
                             ' This INR pairing must stay identical to the copy in the
                             ' ClinicalEventsLite branch above.
@@ -430,7 +430,7 @@ Public Module gpasscode
                                 If inr2t <> "" Then
                                     If DateTime.Compare(inr1, inr2) = 0 Then
                                         scode = "66Q7."
-                                        sexclude = True
+                                        sinclude = True
                                         inrr = inr1t & " to " & inr2t
                                         gpevent.Value = inrr
                                         gpevent.ValueLabel = "Target INR range"
@@ -450,7 +450,7 @@ Public Module gpasscode
                                 If inr1t <> "" Then
                                     If DateTime.Compare(inr1, inr2) = 0 Then
                                         scode = "66Q7."
-                                        sexclude = True
+                                        sinclude = True
                                         inrr = inr1t & " to " & inr2t
                                         gpevent.Value = inrr
                                         gpevent.ValueLabel = "Target INR range"
@@ -462,12 +462,12 @@ Public Module gpasscode
                                 End If
                             End If
 
-                            If sexclude = False Then
+                            If sinclude = False Then
                                 scode = ""
                             End If
-                            sstart = "2"
+                            spriority = "2"
                             If scode <> "" Then
-                                FrmBlank.MainInstance.AddHistoryRow(gpevent.Date, gpevent.Date, gpevent.ValueLabel, gpevent.Value, scode, sstart)
+                                FrmBlank.MainInstance.AddHistoryRow(gpevent.Date, gpevent.Date, gpevent.ValueLabel, gpevent.Value, scode, spriority)
                             End If
                         Catch
 
@@ -478,30 +478,30 @@ Public Module gpasscode
                             sevent = e
                             slabel = ""
                             scode = ""
-                            sstart = ""
+                            spriority = ""
                             If CLng(sevent.Weight) And sevent.Weight > 0 Then
                                 slabel = "Screening - Weight"
                                 scode = "22A.."
-                                sstart = "2"
-                                FrmBlank.MainInstance.AddHistoryRow(sevent.Date.Date, sevent.Date.Date, slabel, sevent.Weight, scode, sstart)
+                                spriority = "2"
+                                FrmBlank.MainInstance.AddHistoryRow(sevent.Date.Date, sevent.Date.Date, slabel, sevent.Weight, scode, spriority)
                             End If
                             If CLng(sevent.Height) And sevent.Height > 0 Then
                                 slabel = "Screening - Height"
                                 scode = "229.."
-                                sstart = "2"
-                                FrmBlank.MainInstance.AddHistoryRow(sevent.Date.Date, sevent.Date.Date, slabel, sevent.Height, scode, sstart)
+                                spriority = "2"
+                                FrmBlank.MainInstance.AddHistoryRow(sevent.Date.Date, sevent.Date.Date, slabel, sevent.Height, scode, spriority)
                             End If
                             If sevent.Systolic And sevent.Systolic > 0 Then
                                 slabel = "Screening - Systolic"
                                 scode = "2469."
-                                sstart = "2"
-                                FrmBlank.MainInstance.AddHistoryRow(sevent.Date.Date, sevent.Date.Date, slabel, sevent.Systolic, scode, sstart)
+                                spriority = "2"
+                                FrmBlank.MainInstance.AddHistoryRow(sevent.Date.Date, sevent.Date.Date, slabel, sevent.Systolic, scode, spriority)
                             End If
                             If sevent.Diastolic And sevent.Diastolic > 0 Then
                                 slabel = "Screening - Diastolic"
                                 scode = "246A."
-                                sstart = "2"
-                                FrmBlank.MainInstance.AddHistoryRow(sevent.Date.Date, sevent.Date.Date, slabel, sevent.Diastolic, scode, sstart)
+                                spriority = "2"
+                                FrmBlank.MainInstance.AddHistoryRow(sevent.Date.Date, sevent.Date.Date, slabel, sevent.Diastolic, scode, spriority)
                             End If
                         Catch
 
