@@ -90,7 +90,7 @@ Public Class FrmBlank
         Else
             CBoxConsult.Items.AddRange(New String() {"Clinic", "Surgery consultation", "Telephone", "Home visit"})
             p = vGetPatient()
-            If ClinicianName IsNot Nothing Then CBoxClinician.Items.Add(ClinicianName.Name)
+            If CurrentClinician IsNot Nothing Then CBoxClinician.Items.Add(CurrentClinician.Name)
             CBoxClinician.SelectedIndex = CBoxClinician.Items.Count - 1
             ' Vision takes no free-text notes from a template.
             ClinicalNotes.Visible = False
@@ -103,7 +103,7 @@ Public Class FrmBlank
             Exit Sub
         End If
         PatientName = p.FullName
-        PatientAge = p.DateOfBirth
+        PatientDOB = p.DateOfBirth
     End Sub
 
     Private Sub CBoxConsult_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles CBoxConsult.SelectedIndexChanged

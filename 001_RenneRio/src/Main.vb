@@ -19,8 +19,8 @@ Public Module Main
     Public pt As Patient
     Public EncounterType As EnumEncounterType = Nothing
     Public PatientName As String
-    Public PatientAge As Date
-    Public ClinicianName As Object
+    Public PatientDOB As Date
+    Public CurrentClinician As Object
     Public ClinicalSystem As Short
     Public intSeq As Integer
     Public sTime As String

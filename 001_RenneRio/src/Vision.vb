@@ -8,15 +8,15 @@ Public Module Vision
     ''' <summary>
     ''' Module-level state shared by every call. Nothing in this module assigns consultId or
     ''' patientId after their initial zero; they change only through the calls they are passed to,
-    ''' starting with SendMessageToApp in vGetPatient. Clinician is set in vGetPatient and written
+    ''' starting with SendMessageToApp in vGetPatient. staffId is set in vGetPatient and written
     ''' as staff_id by vSaveEncounter, so vGetPatient must run first.
     ''' </summary>
     Private consultId As Integer = 0
-    Private Clinician As Integer = 0
+    Private staffId As Integer = 0
     Private patientId As Integer = 0
 
     ''' <summary>
-    ''' Returns the patient open in Vision and also sets Clinician and Main.ClinicianName. It
+    ''' Returns the patient open in Vision and also sets staffId and Main.CurrentClinician. It
     ''' returns Nothing when no patient is selected or ParsePatient returns no XML. If the XML does
     ''' not parse it returns an empty Patient instead.
     ''' </summary>
@@ -58,9 +58,9 @@ Public Module Vision
         ' A zero or negative patientId means no patient is selected, so Nothing is returned.
         If patientId > 0 Then
             ' vClinician returns the id as text; CInt converts it back.
-            Clinician = CInt(vClinician)
+            staffId = CInt(vClinician)
 
-            Main.ClinicianName = vGetClinician(objFiling, Clinician)
+            Main.CurrentClinician = vGetClinician(objFiling, staffId)
 
             Dim hClinician As String = ""
             Dim xmlCon As String = "<patient><patient_id>" & patientId & "</patient_id></patient>"
@@ -909,7 +909,7 @@ Public Module Vision
         xmlStr = xmlStr & "        <patient_id>" & pID & "</patient_id>" & vbCrLf
         xmlStr = xmlStr & "    </patient>" & vbCrLf
         xmlStr = xmlStr & "    <clinician>" & vbCrLf
-        xmlStr = xmlStr & "        <staff_id>" & Clinician & "</staff_id>" & vbCrLf
+        xmlStr = xmlStr & "        <staff_id>" & staffId & "</staff_id>" & vbCrLf
         xmlStr = xmlStr & "    </clinician>" & vbCrLf
 
         ' rcData is inserted as raw XML and must be a well-formed fragment.
@@ -975,7 +975,7 @@ Public Module Vision
             xmlStr = xmlStr & "        <patient_id>" & pID & "</patient_id>" & vbCrLf
             xmlStr = xmlStr & "    </patient>" & vbCrLf
             xmlStr = xmlStr & "    <clinician>" & vbCrLf
-            xmlStr = xmlStr & "        <staff_id>" & Clinician & "</staff_id>" & vbCrLf
+            xmlStr = xmlStr & "        <staff_id>" & staffId & "</staff_id>" & vbCrLf
             xmlStr = xmlStr & "    </clinician>" & vbCrLf
 
             xmlStr = xmlStr & Main.rcData2

@@ -28,10 +28,10 @@ Partial Public Class Diabetes
 
         Me.Text = "(Diabetes) " & Main.PatientName
 
-        ' PatientAge is compared as a date against the day sixteen years before today, so a later
+        ' PatientDOB is compared as a date against the day sixteen years before today, so a later
         ' date means under 16. A patient born fifteen years ago gets NoBMI; one born seventeen
         ' years ago does not.
-        If Main.PatientAge > Today.AddYears(-16) Then
+        If Main.PatientDOB > Today.AddYears(-16) Then
             NoBMI = True    'no BMI data this is a child 
         End If
 

@@ -21,11 +21,11 @@ Public Class FrmChristo
         Dim TempPatient As NewGpass.Patient
         ' The patient comes from FrmBlank.p, which must be set before this form loads.
         TempPatient = FrmBlank.p
-        ' When ClinicalSystem is 2, Main.ClinicianName must hold a NewGpass.Clinician. TryCast
+        ' When ClinicalSystem is 2, Main.CurrentClinician must hold a NewGpass.Clinician. TryCast
         ' gives Nothing for anything else, and Name cannot then be read.
         If Main.ClinicalSystem = FrmBlank.Systems.VISION Then
             Dim TempAssessor As NewGpass.Clinician
-            TempAssessor = TryCast(Main.ClinicianName, NewGpass.Clinician)
+            TempAssessor = TryCast(Main.CurrentClinician, NewGpass.Clinician)
             TxtAssessor.Text = TempAssessor.Name
         Else
             ' Otherwise a clinician must already be selected in CBoxClinician on the Drugmisuse

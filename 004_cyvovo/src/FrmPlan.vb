@@ -45,12 +45,12 @@ Public Class FrmPlan
     ''' <param name="e"></param>
     ''' <remarks></remarks>
     Private Sub FrmPlan_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
-        ' When ClinicalSystem is 2, the assessor name comes from RenneRio.Main.ClinicianName.
+        ' When ClinicalSystem is 2, the assessor name comes from RenneRio.Main.CurrentClinician.
         ' Otherwise it comes from the clinician selected on Drugmisuse. The plan date starts as
         ' the consultation date.
         Dim p As NewGpass.Patient = RenneRio.FrmBlank.p
         If RenneRio.Main.ClinicalSystem = RenneRio.FrmBlank.Systems.VISION Then
-            Dim c As NewGpass.Clinician = TryCast(RenneRio.Main.ClinicianName, NewGpass.Clinician)
+            Dim c As NewGpass.Clinician = TryCast(RenneRio.Main.CurrentClinician, NewGpass.Clinician)
             TxtAssessor.Text = c.Name
         Else
             TxtAssessor.Text = Drugmisuse.CBoxClinician.SelectedItem.ToString

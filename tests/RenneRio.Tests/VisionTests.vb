@@ -24,7 +24,7 @@ Public Class VisionTests
         Assert.Equal(NewGpass.EnumSex.Male, Patient.Sex)
         Assert.Equal(#4/12/1968#, Patient.DateOfBirth)
         Assert.Equal(1204681235.0, Patient.CHINumber)
-        Assert.Equal("Dr Morgan Ellen", Main.ClinicianName.Name)
+        Assert.Equal("Dr Morgan Ellen", Main.CurrentClinician.Name)
     End Sub
 
     <Fact>
