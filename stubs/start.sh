@@ -26,9 +26,9 @@ usage() {
 }
 [ $# -ge 1 ] || usage
 case "$1" in
-    lo_alcbi|loalcbi) project="$repo/002_loalcbi/src"; exe="$project/bin/Debug/loalcbi.exe" ;;
-    mirinex)          project="$repo/003_mirinex/src"; exe="$project/bin/Debug/mirinex.exe" ;;
-    cyvovo)           project="$repo/004_cyvovo/src";  exe="$project/bin/Debug/cyvovo.exe" ;;
+    lo_alcbi|loalcbi) project="$repo/lo_alcbi/src"; exe="$project/bin/Debug/loalcbi.exe" ;;
+    mirinex)          project="$repo/mirinex/src"; exe="$project/bin/Debug/mirinex.exe" ;;
+    cyvovo)           project="$repo/cyvovo/src";  exe="$project/bin/Debug/cyvovo.exe" ;;
     *) usage ;;
 esac
 shift

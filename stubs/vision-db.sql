@@ -143,7 +143,7 @@ INSERT INTO repeats (master_id, auditflag, last_issue, bnf_code, drugname, dosag
     (1, 1, '2024-03-01', '02120000', 'Atorvastatin 20mg tablets', 'One at night', 0),
     (1, 1, '2022-01-10', '06010202', 'Metformin 500mg tablets', 'One twice daily', 1);
 
--- More diabetes history for patient 1 (the diabetes template 003_mirinex): care, foot checks, and
+-- More diabetes history for patient 1 (the diabetes template mirinex): care, foot checks, and
 -- readings over time for its trend graphs. Readings are later than the rows above.
 INSERT INTO clinical (master_id, auditflag, sysdate, Eventdate, read_code, read_term, text, UNITS, Systolic, Diastolic, WeightKG, BMI, WAIST_CM, HeightCM, Num_Result, NUMERIC1, QUALIFIER) VALUES
     (1, 1, '2015-05-07 09:42:00', '2015-05-07', '9i21.00', 'Scottish - ethn cat 2001census', NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL),
@@ -175,7 +175,7 @@ INSERT INTO therapy (master_id, auditflag, Eventdate, bnf_code, name, dosage, re
     (1, 1, '2025-05-02', '02050502', 'Losartan 50mg tablets', 'One daily', 14, 1),
     (1, 1, '2026-09-01', '02120000', 'Atorvastatin 40mg tablets', 'One at night', 12, 0);
 
--- Alcohol history for patient 1 (the alcohol brief intervention template 002_loalcbi): units on
+-- Alcohol history for patient 1 (the alcohol brief intervention template lo_alcbi): units on
 -- the heaviest day and a week, a brief intervention, and 5 Shot and FAST scores.
 INSERT INTO clinical (master_id, auditflag, sysdate, Eventdate, read_code, read_term, text, UNITS, Systolic, Diastolic, WeightKG, BMI, WAIST_CM, HeightCM, Num_Result, NUMERIC1, QUALIFIER) VALUES
     (1, 1, '2024-03-14 10:26:00', '2024-03-14', '136Z.00', 'Alcohol consumption NOS', NULL, 9, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL),
@@ -186,7 +186,7 @@ INSERT INTO clinical (master_id, auditflag, sysdate, Eventdate, read_code, read_
     (1, 1, '2026-06-10 11:03:00', '2026-06-10', '6892.00', 'Alcohol consumption screen', '3', NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL),
     (1, 1, '2026-06-10 11:10:00', '2026-06-10', '9k1A.00', 'Brief interv for excessive alc consump completd', 'leaflet given', NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL);
 
--- Drug misuse history for patient 1 (the drug misuse template 004_cyvovo): enhanced service,
+-- Drug misuse history for patient 1 (the drug misuse template cyvovo): enhanced service,
 -- treatment agreement, SMR, consultations, toxicology, BBV care, and prescribing regimes (8BA9.)
 -- written as the template writes them: "<status> <drug>; <dose> Daily; Dispensed <frequency>".
 INSERT INTO clinical (master_id, auditflag, sysdate, Eventdate, read_code, read_term, text, UNITS, Systolic, Diastolic, WeightKG, BMI, WAIST_CM, HeightCM, Num_Result, NUMERIC1, QUALIFIER) VALUES
