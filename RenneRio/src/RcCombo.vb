@@ -446,8 +446,8 @@ Partial Public Class RcCombo
         RCtermIDE = Cbo.TermIDE
         ' Priority is written to the field so PriorityChange fires once, from the block below.
         ' Other systems keep the previous priority.
-        If ClinicalSystem = FrmBlank.Systems.GPASS Then intPriority = CShort(2) '2
-        If ClinicalSystem = FrmBlank.Systems.VISION Then intPriority = CShort(3) '3
+        If ClinicalSystem = FrmBlank.Systems.GPASS Then intPriority = 2
+        If ClinicalSystem = FrmBlank.Systems.VISION Then intPriority = 3
         Extension = Cbo.Extension
         HiddenExtension = Cbo.HiddenExtension
         EpisodeType = Cbo.EpisodeType

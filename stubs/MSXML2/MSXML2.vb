@@ -106,7 +106,7 @@ Namespace MSXML2
                     Case XmlNodeType.Whitespace, XmlNodeType.SignificantWhitespace
                         Return XmlNodeType.Text
                     Case Else
-                        Return CInt(_node.NodeType)
+                        Return _node.NodeType
                 End Select
             End Get
         End Property

@@ -134,9 +134,8 @@ Namespace VVFILINGLib
             Dim outPath As String = Environment.GetEnvironmentVariable("VISION_FILED_OUT")
             If Not String.IsNullOrEmpty(outPath) Then
                 Try
-                    Dim text As String = message
-                    If Not text.EndsWith(vbLf, StringComparison.Ordinal) Then text &= vbLf
-                    IO.File.AppendAllText(outPath, text, New UTF8Encoding(False))
+                    If Not message.EndsWith(vbLf, StringComparison.Ordinal) Then message &= vbLf
+                    IO.File.AppendAllText(outPath, message, New UTF8Encoding(False))
                     written = True
                 Catch ex As Exception When TypeOf ex Is IOException OrElse TypeOf ex Is UnauthorizedAccessException
                     written = False

@@ -189,7 +189,7 @@ Namespace Microsoft.Office.Interop.Word
                     Case ControlChars.Lf : Escaped.Append("\par ")
                     Case ControlChars.Cr
                     Case Else
-                        If AscW(C) < 128 Then Escaped.Append(C) Else Escaped.Append("\u" & CShort(AscW(C) - If(AscW(C) > 32767, 65536, 0)) & "?")
+                        If AscW(C) < 128 Then Escaped.Append(C) Else Escaped.Append("\u" & (AscW(C) - If(AscW(C) > 32767, 65536, 0)) & "?")
                 End Select
             Next
             Owner.Active.Replace(Escaped.ToString)
