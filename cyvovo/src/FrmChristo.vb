@@ -209,7 +209,7 @@ Public Class FrmChristo
         Dim oChristoWord As Word.Application = Nothing 'Word Application
         Try 'Create an instance of Microsoft Word
             ' CreateObject starts a new Word process through COM, so Word must be installed. The
-            ' Quit at the end of the Try, or in the Catch after a failure, ends that process.
+            ' Quit in the Finally ends that process, also after a failure.
             oChristoWord = CreateObject("Word.Application") 'Open As Object
             'We have to use a temp file as proc merge is unsupported
             Christopath = Drugmisuse.extractresource("christo.doc", My.Resources.lo_christo_template)
@@ -451,18 +451,18 @@ Public Class FrmChristo
             ' False closes without saving again; in the attach branch the save has already
             ' happened.
             ChristoDoc.Close(False)
-            oChristoWord.Application.Quit()
 
         Catch ex As Exception
             ' Any failure, such as Word being absent or a bookmark not found, shows the full
             ' exception. The score below is still recorded and the form still closes.
+            MsgBox(ex.ToString)
+        Finally
             If oChristoWord IsNot Nothing Then
                 Try
                     oChristoWord.Application.Quit()
                 Catch
                 End Try
             End If
-            MsgBox(ex.ToString)
         End Try
 
         ' A blank score (no answer ever chosen) or a total of 0 leaves the parent consultation
@@ -721,7 +721,16 @@ Public Class FrmChristo
                 ChristoDoc.PrintOut()
             End If
             ChristoDoc.Close(False)
-            oChristoWord.Application.Quit()
+            MsgBox("The file has been sent to the printer.")
+        Catch ex As Exception
+            MsgBox(ex.ToString)
+        Finally
+            If oChristoWord IsNot Nothing Then
+                Try
+                    oChristoWord.Application.Quit()
+                Catch
+                End Try
+            End If
             ' The file is deleted only after the document is closed and Word has quit, since Word
             ' holds it open until then. A failed delete is ignored and the print stands.
             Try
@@ -731,21 +740,6 @@ Public Class FrmChristo
                 End If
             Catch
             End Try
-            MsgBox("The file has been sent to the printer.")
-        Catch ex As Exception
-            If oChristoWord IsNot Nothing Then
-                Try
-                    oChristoWord.Application.Quit()
-                Catch
-                End Try
-            End If
-            Try
-                If File.Exists(Christopath) Then
-                    File.Delete(Christopath)
-                End If
-            Catch
-            End Try
-            MsgBox(ex.ToString)
         End Try
         BtnSave.Enabled = True
         BtnClose.Enabled = True
