@@ -621,13 +621,12 @@ Public Module gpasscode
 
     Public Sub gSetSavingInfo(ByVal flag As Boolean)
 
-        ' This writes to the same HKCU\talrivik value name as gSetClinician. Whichever of the two
-        ' runs last overwrites the other's value.
+        ' This writes beside gSetClinician's value under HKCU\talrivik, in a value of its own.
         Dim reg As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser
         Dim regKey As Microsoft.Win32.RegistryKey
         regKey = reg.CreateSubKey("talrivik")
         Try
-            regKey.SetValue(gUser.UserID, flag)
+            regKey.SetValue(gUser.UserID & "Saving", flag)
         Finally
             regKey.Close()
         End Try

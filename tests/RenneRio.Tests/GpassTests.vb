@@ -67,6 +67,9 @@ Public Class GpassTests
         Assert.Equal("Dr Ann Smith", Main.NewEncounter.Clinician.Name)
         Assert.Equal("Seen with daughter", Main.NewEncounter.Comment)
         Assert.Contains(FrmBlank.p.ClinicalEvents.Cast(Of Object), Function(Evt) TypeOf Evt Is NewGpass.ReadCodeEvent AndAlso Evt.ReadCode = "6896.")
+        ' The saving option is kept beside the remembered clinician, not over it.
+        gpasscode.gSetSavingInfo(True)
+        Assert.Equal("Dr Ann Smith", Microsoft.Win32.Registry.CurrentUser.OpenSubKey("talrivik").GetValue(Main.gUser.UserID))
     End Sub
 
     <Fact>
