@@ -75,6 +75,8 @@ Public Class DiabetesTests
                  Entry(#9/15/2026#, "44PH.", "Total cholesterol measurement", "4.1")
                  Entry(#3/14/2024#, "137S.", "Ex smoker")
                  Entry(#9/15/2026#, "8BL0.", "Patient on maximal tolerated antihypertensive therapy")
+                 Entry(#9/15/2026#, "46N4.", "Urine albumin", "12")
+                 Entry(#9/15/2026#, "6719.", "Referral to consultant")
              End Sub)
         Dim Grid As DataGridView = Template.HistGridX
         Assert.Equal(25, Grid.Rows.Count)
@@ -93,7 +95,8 @@ Public Class DiabetesTests
         Assert.Equal(Color.Gray, Grid(1, 22).Style.ForeColor)
         Assert.Equal(Color.Gray, Grid(1, 23).Style.ForeColor)
         Assert.Equal(#9/15/2026#.ToShortDateString, Template.GridArray3(28, 1))
-        Assert.Equal(7, Template.Histgrid.Rows.Count)
+        Assert.Equal("12", Grid(3, 20).Value)
+        Assert.Equal(8, Template.Histgrid.Rows.Count)
     End Sub
 
     <Fact>
