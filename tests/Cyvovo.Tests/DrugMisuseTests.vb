@@ -69,11 +69,13 @@ Public Class DrugMisuseTests
                  Entry(#6/1/2026#, "A707X", "Chronic viral hepatitis C")
                  Entry(#10/5/2026#, "9kR..", "Chronic hep annual review", "Declined")
                  Entry(#5/1/2024#, "8B3U.", "Medication review due")
+                 Entry(#3/1/2026#, "65F6.", "Hepatitis B booster")
              End Sub)
         Dim Grid As DataGridView = Template.HistGridX
         Assert.Equal(30, Grid.Rows.Count)
         Assert.Equal("Drug misuse - NES commenced (On)", Grid(1, 2).Value)
         Assert.Equal(#3/1/2026#.ToShortDateString, Grid(2, 2).Value)
+        Assert.Equal("Hepatitis B booster", Grid(3, 5).Value)
         Assert.Equal("Previously injecting drug user", Grid(3, 7).Value)
         Assert.Equal("Chronic viral hepatitis C recorded on " & #6/1/2026#.ToShortDateString, Grid(3, 10).Value)
         ' The review's extension is read back as the referral status at that review.
